@@ -1,0 +1,419 @@
+Option Explicit On 
+
+Imports System.Data.SqlServerCe
+Imports iPocket.iPocketDataSetUtil
+
+Partial Public Class FrmDetails
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Returns "0" when the cell cannot be read, for example when CurrentRowIndex is -1 because the
+    ''' grid has no rows.
+    ''' </summary>
+    Public Function ΠάρεΤιμήΚελιούΤρέχουσαςΓραμμής(ByVal ColumnIndex As Integer) As String
+
+        Try
+
+            ΠάρεΤιμήΚελιούΤρέχουσαςΓραμμής = DetailsDataGrid.Item(ΕπιλεγμένηΓραμμήGet, ColumnIndex)
+        Catch ex As Exception
+            ΠάρεΤιμήΚελιούΤρέχουσαςΓραμμής = "0"
+        End Try
+
+
+    End Function
+    ''' <summary>
+    ''' Returns "-" instead of "0" on failure, so callers can tell a read failure from a zero value.
+    ''' </summary>
+    Public Function ΠάρεΤιμήΚελιούΓραμμής(ByVal RowIndex As Integer, ByVal ColumnIndex As Integer) As String
+
+        Try
+
+            ΠάρεΤιμήΚελιούΓραμμής = DetailsDataGrid.Item(RowIndex, ColumnIndex)
+        Catch ex As Exception
+            ΠάρεΤιμήΚελιούΓραμμής = "-"
+        End Try
+
+    End Function
+
+
+    Public Function ΕπιλεγμένηΓραμμήGet() As Integer
+        ΕπιλεγμένηΓραμμήGet = DetailsDataGrid.CurrentRowIndex
+    End Function
+
+    ''' <summary>
+    ''' Each getter below reads a fixed column index, so the grid's column order must match these
+    ''' indices.
+    ''' </summary>
+    Public Function ΚωδικόςΕπιλεγμένηςΓραμμήςGet() As String
+        ΚωδικόςΕπιλεγμένηςΓραμμήςGet = ΠάρεΤιμήΚελιούΤρέχουσαςΓραμμής(0)
+    End Function
+    Public Function ΠεριγραφήΕπιλεγμένηςΓραμμήςGet() As String
+        ΠεριγραφήΕπιλεγμένηςΓραμμήςGet = ΠάρεΤιμήΚελιούΤρέχουσαςΓραμμής(1)
+    End Function
+    Public Function ΠοσότηταΕπιλεγμένηςΓραμμήςGet() As String
+        ΠοσότηταΕπιλεγμένηςΓραμμήςGet = ΠάρεΤιμήΚελιούΤρέχουσαςΓραμμής(2)
+    End Function
+
+    Public Function ΤιμήΕπιλεγμένηςΓραμμήςGet() As String
+        ΤιμήΕπιλεγμένηςΓραμμήςGet = ΠάρεΤιμήΚελιούΤρέχουσαςΓραμμής(3)
+    End Function
+
+    Public Function ΕκπτωσηΕπιλεγμένηςΓραμμήςGet() As String
+        ΕκπτωσηΕπιλεγμένηςΓραμμήςGet = ΠάρεΤιμήΚελιούΤρέχουσαςΓραμμής(4)
+    End Function
+
+    Public Function ΣύνολοΕπιλεγμένηςΓραμμήςGet() As String
+        ΣύνολοΕπιλεγμένηςΓραμμήςGet = ΠάρεΤιμήΚελιούΤρέχουσαςΓραμμής(5)
+    End Function
+
+    Public Function idΕπιλεγμένηςΓραμμήςGet() As String
+        idΕπιλεγμένηςΓραμμήςGet = ΠάρεΤιμήΚελιούΤρέχουσαςΓραμμής(6)
+    End Function
+    Public Function idHeaderΕπιλεγμένηςΓραμμήςGet() As String
+        idHeaderΕπιλεγμένηςΓραμμήςGet = ΠάρεΤιμήΚελιούΤρέχουσαςΓραμμής(7)
+    End Function
+
+
+    Private Function HeaderIDTextBoxGet() As Integer
+
+        Try
+            ' Empty or non-numeric text fails the implicit conversion and yields 0.
+            HeaderIDTextBoxGet = Me.IdTextBox1.Text
+        Catch ex As Exception
+            HeaderIDTextBoxGet = 0
+        End Try
+    End Function
+
+    Private Sub FrmDetails_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+
+        ' With header id 0 the filter is left as it was, not cleared.
+        If HeaderIDTextBoxGet() <> 0 Then
+            DetailsBindingSource.Filter = "HeaderId = " & HeaderIDTextBoxGet()
+        End If
+        TabPage2.Hide()
+        TabPage3.Hide()
+        Label9.Text = FrmCust.ΕπωνυμίαΠελάτη() & vbNewLine & "Σύνολα παραστατικού:"
+    End Sub
+
+    Private Sub FrmDetails_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus
+        Cursor.Current = Cursors.Default
+    End Sub
+
+    Private Sub FrmDetails_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        Select Case e.KeyData
+            Case Keys.Enter
+                MsgBox("Διαδικασία εκτύπωσης")
+                ' Printing runs only after a save, when the print button is visible. The message
+                ' box is shown either way.
+                If PictureBox4.Visible = True Then
+                    ΠάτησαΤοΚουμπίΕκτύπωσης()
+                End If
+        End Select
+    End Sub
+
+    Private Sub FrmDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If DesignerUtil.IsRunTime Then
+            Me.ParamsTableAdapter.Fill(Me.IPocketDataSet.params)
+        End If
+        If DesignerUtil.IsRunTime Then
+            Me.DetailsTableAdapter.Fill(Me.IPocketDataSet.Details)
+        End If
+        If DesignerUtil.IsRunTime Then
+            Me.HeadersTableAdapter.Fill(Me.IPocketDataSet.Headers)
+        End If
+        ' Details is filled twice. This query runs last, so its rows are the ones the grid binds
+        ' to.
+        If DesignerUtil.IsRunTime Then
+            Me.DetailsTableAdapter.FillBy_ΓιαGridακι(Me.IPocketDataSet.Details)
+        End If
+        Cursor.Current = Cursors.Default
+    End Sub
+
+    Sub ΔιαγραφήΓραμμής()
+        ' Totals are recomputed after every removal so the textboxes never show a removed line.
+        DetailsBindingSource.Remove(DetailsBindingSource.Current)
+        ΕνημέρωσηΣυνόλων()
+    End Sub
+
+    Sub ΚλήσηΛίσταςΕιδώνΓιαΕπιλογήΣεΠαραστατικό()
+
+        Cursor.Current = Cursors.WaitCursor
+        ' A blank row is added and the grid focused before the product list opens.
+        DetailsBindingSource.AddNew()
+        DetailsDataGrid.Focus()
+        FrmProd.Show()
+        FrmProd.PictureBox1.Visible = True
+        Cursor.Current = Cursors.Default
+
+    End Sub
+
+    Private Sub PictureBox1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+
+        'κλήση φόρμας λίστας Ειδών για επιλογή σε παραστατικό
+        ΚλήσηΛίσταςΕιδώνΓιαΕπιλογήΣεΠαραστατικό()
+        ΕνημέρωσηΣυνόλων()
+    End Sub
+
+    Private Sub PictureBox3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
+        ' In the saved state this returns to line editing. Otherwise the document's detail and
+        ' header rows are deleted from the database and the form is hidden.
+        If PictureBox4.Visible = True Then
+            PictureBox4.Visible = False
+            PictureBox1.Visible = True
+            PictureBox2.Visible = True
+            PictureBox3.Visible = False
+            TabPage1.Show()
+            TabControl1.SelectedIndex = 0
+        Else
+
+            DetailsTableAdapter.DeleteQueryByIdHeader(HeaderIDTextBoxGet())
+            HeadersTableAdapter.DeleteQueryByIdHeader(HeaderIDTextBoxGet())
+            Me.Hide()
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' A blank or non-numeric cell counts as 0, so an unfilled new row adds nothing to the sums.
+    ''' </summary>
+    Private Function ΠοσότηταΓραμμήςGet(ByVal i As Integer)
+        ΠοσότηταΓραμμήςGet = 0
+        Try
+            ΠοσότηταΓραμμήςGet = CDbl(DetailsDataGrid.Item(i, 2))
+
+        Catch ex As Exception
+            ΠοσότηταΓραμμήςGet = 0
+        End Try
+    End Function
+
+    Private Function ΚαθαρήΑξίαΓραμμήςGet(ByVal i As Integer)
+        ΚαθαρήΑξίαΓραμμήςGet = 0
+        Try
+            ΚαθαρήΑξίαΓραμμήςGet = CDbl(DetailsDataGrid.Item(i, 5))
+
+        Catch ex As Exception
+            ΚαθαρήΑξίαΓραμμήςGet = 0
+        End Try
+    End Function
+    Private Function ΦΠΑΑξίαΓραμμήςGet(ByVal i As Integer)
+        ΦΠΑΑξίαΓραμμήςGet = 0
+        Try
+            ΦΠΑΑξίαΓραμμήςGet = CDbl(DetailsDataGrid.Item(i, 6))
+
+        Catch ex As Exception
+            ΦΠΑΑξίαΓραμμήςGet = 0
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Empty text in the line total box counts as 0 instead of throwing.
+    ''' </summary>
+    Private Function ΚαθαρήΑξίαΤηςΤρέχουσαςΓραμμήςGet() As Double
+        'επιστρέφει την καθαρή αξία της τρέχουσας (επεξεργαζόμενης) γραμμης
+        Try
+            ΚαθαρήΑξίαΤηςΤρέχουσαςΓραμμήςGet = Me.TotalTextBox.Text
+
+        Catch ex As Exception
+            ΚαθαρήΑξίαΤηςΤρέχουσαςΓραμμήςGet = 0
+        End Try
+
+    End Function
+
+    Private Function ΦΠΑΑξίαΤηςΤρέχουσαςΓραμμήςGet() As Double
+        'επιστρέφει το ΦΠΑ της τρέχουσας (επεξεργαζόμενης) γραμμης
+        Try
+            ΦΠΑΑξίαΤηςΤρέχουσαςΓραμμήςGet = TotalVATTextBox.Text
+
+        Catch ex As Exception
+            ΦΠΑΑξίαΤηςΤρέχουσαςΓραμμήςGet = 0
+        End Try
+
+    End Function
+    Private Sub ΕνημέρωσηΝέουΥπολοίπουΣταΣύνολα()
+        ' A failed conversion here skips only that statement. The affected variable stays 0, and
+        ' the balance is still written.
+        On Error Resume Next
+        Dim ΠαλιάΑξίαΥπολοίπου As Double
+        Dim ΚαθαρήΑξίαΥπολοίπου As Double
+        Dim Υπόλοιπο As Double
+        Dim Πρόσημο As Double
+
+        ΠαλιάΑξίαΥπολοίπου = FrmCust.ΥπόλοιποTextBox.Text
+        Πρόσημο = FrmParast.ΠρόσημοΣυναλλασσόμενου()
+        Dim ΠαλιάΕίσπραξη As Double
+
+        ΠαλιάΕίσπραξη = TextBoxΕίσπραξη.Text
+        ΚαθαρήΑξίαΥπολοίπου = TextBoxΤελΑξία.Text
+        Υπόλοιπο = (ΚαθαρήΑξίαΥπολοίπου - ΠαλιάΕίσπραξη) * Πρόσημο + ΠαλιάΑξίαΥπολοίπου
+        TextBoxΝέοΥπόλ.Text = Υπόλοιπο.ToString
+    End Sub
+
+    Function ΠλήθοςΓραμμώνGet() As Integer
+        'Επιστρέφει το συνολικό αριθμό των γραμμών του αντικειμένου
+        Try
+            ΠλήθοςΓραμμώνGet = Me.DetailsBindingSource.Count
+        Catch ex As Exception
+            ΠλήθοςΓραμμώνGet = 0
+        End Try
+
+    End Function
+
+    Private Sub ΕνημέρωσηΣυνόλωνΚαθΑξίαTextBox(ByVal Sums As Double)
+
+        Try
+            ' Example: 12.5 is shown as "12.50". If formatting fails, 0 is shown.
+            TextBoxΚαθΑξία.Text = Format(CDbl(Sums.ToString), "0.00")
+        Catch x As Exception
+            TextBoxΚαθΑξία.Text = 0
+        End Try
+
+    End Sub
+
+    Private Sub ΕνημέρωσηΣυνόλωνTextBoxΦΠΑ(ByVal SumsΦΠΑ As Double)
+        Try
+            TextBoxΦΠΑ.Text = Format(CDbl(SumsΦΠΑ.ToString), "0.00")
+        Catch x As Exception
+            TextBoxΦΠΑ.Text = 0
+        End Try
+
+    End Sub
+    Private Sub ΕνημέρωσηΣυνόλωνΤελΑξία(ByVal SumsΣύνολο As Double)
+
+        Try
+            TextBoxΤελΑξία.Text = Format(CDbl(SumsΣύνολο.ToString), "0.00")
+        Catch x As Exception
+            TextBoxΤελΑξία.Text = 0
+        End Try
+
+    End Sub
+
+    Private Sub ΕνημέρωσηΣυνόλωνΕίσπραξη()
+        Try
+            ' The receipt copies the gross amount rounded to two decimals.
+            TextBoxΕίσπραξη.Text = Format(CDbl(TextBoxΤελΑξία.Text.ToString), "0.00")
+        Catch x As Exception
+            TextBoxΕίσπραξη.Text = 0
+        End Try
+    End Sub
+
+    Sub ΕνημέρωσηΣυνόλων()
+        Cursor.Current = Cursors.WaitCursor
+        ' A failing row read does not stop the loop. The textboxes are written with whatever was
+        ' summed.
+        On Error Resume Next
+        Dim iRow As Integer
+        Dim ΣύνολοΚαθαράςΑξίαςΧωρίςΦΠΑ As Double = 0
+        Dim ΣύνολοΦΠΑ As Double = 0
+        Dim ΣύνολοΤελΑξίας As Double = 0
+
+
+        ' The quantity total is reset on every recompute so repeated calls do not accumulate.
+        SumsΣυνΠοσότητα = 0
+        iRow = 0
+
+        ' The loop bound is read once, so with no rows nothing is added and all totals stay 0.
+        ' With more than one row each total is read from the grid by row index. With exactly one
+        ' row the net and VAT come from TotalTextBox and TotalVATTextBox, which hold the values of
+        ' the row being edited.
+        For iRow = 0 To ΠλήθοςΓραμμώνGet() - 1
+            If ΠλήθοςΓραμμώνGet() > 1 Then
+                ΣύνολοΚαθαράςΑξίαςΧωρίςΦΠΑ += ΚαθαρήΑξίαΓραμμήςGet(iRow)
+                ΣύνολοΦΠΑ += ΦΠΑΑξίαΓραμμήςGet(iRow)
+                ΣύνολοΤελΑξίας = ΣύνολοΚαθαράςΑξίαςΧωρίςΦΠΑ + ΣύνολοΦΠΑ
+                SumsΣυνΠοσότητα += ΠοσότηταΓραμμήςGet(iRow)
+            Else
+                'για να υπακολογίσει τα σύνολα θα πρέπει να είναι τοποθαετηένος
+                'ο εντοπιστής στην πρώτη γραμμη κάθε φορά
+                DetailsBindingSource.MoveFirst()
+                ΣύνολοΚαθαράςΑξίαςΧωρίςΦΠΑ += ΚαθαρήΑξίαΤηςΤρέχουσαςΓραμμήςGet()
+                ΣύνολοΦΠΑ += ΦΠΑΑξίαΤηςΤρέχουσαςΓραμμήςGet()
+                ΣύνολοΤελΑξίας = ΣύνολοΚαθαράςΑξίαςΧωρίςΦΠΑ + ΣύνολοΦΠΑ
+                SumsΣυνΠοσότητα += ΠοσότηταΓραμμήςGet(iRow)
+                DetailsBindingSource.MoveNext()
+            End If
+        Next
+        ΕνημέρωσηΣυνόλωνΚαθΑξίαTextBox(ΣύνολοΚαθαράςΑξίαςΧωρίςΦΠΑ)
+        ΕνημέρωσηΣυνόλωνTextBoxΦΠΑ(ΣύνολοΦΠΑ)
+        ΕνημέρωσηΣυνόλωνΤελΑξία(ΣύνολοΤελΑξίας)
+        ' A payment type of 1 takes the whole gross amount as the receipt. Any other value sets
+        ' the receipt to 0.
+        If Me.TextBoxΤρΠληρωμής.Text = 1 Then
+            ΕνημέρωσηΣυνόλωνΕίσπραξη()
+        Else
+            TextBoxΕίσπραξη.Text = 0
+        End If
+
+        Cursor.Current = Cursors.Default
+
+    End Sub
+    Private Sub PictureBox2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
+
+        'Όπως και στην κλειση της φορμας
+        If ΠλήθοςΓραμμώνGet() = 0 Then
+            Try
+                HeadersTableAdapter.DeleteQueryByIdHeader((HeaderIDTextBoxGet()))
+            Catch ex As Exception
+            End Try
+            Try
+                DetailsTableAdapter.DeleteQueryByIdHeader((HeaderIDTextBoxGet()))
+            Catch ex As Exception
+            End Try
+            ΕκλεισαΤοΠαραστατικό()
+        Else
+            If MsgBox("Να αποθηκευτεί;", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                ΕνημέρωσηΣυνόλων()
+                TabControl1.SelectedIndex = 3
+                PictureBox1.Visible = False
+
+
+                ' The print button takes the exact place and size of the add button it replaces.
+                PictureBox4.Top = PictureBox1.Top
+                PictureBox4.Left = PictureBox1.Left
+                PictureBox4.Width = PictureBox1.Width
+                PictureBox4.Height = PictureBox1.Height
+                PictureBox4.Visible = True
+                TabPage1.Hide()
+                ΕνημέρωσηHeader(HeaderIDTextBoxGet())
+                ΕγγραφήΣεTextΓιαΕκτύπωση()
+                PictureBox3.Visible = True
+                PictureBox2.Visible = False
+            Else
+                Try
+                    HeadersTableAdapter.DeleteQueryByIdHeader((HeaderIDTextBoxGet()))
+                Catch ex As Exception
+                End Try
+                Try
+                    DetailsTableAdapter.DeleteQueryByIdHeader((HeaderIDTextBoxGet()))
+                Catch ex As Exception
+                End Try
+                ΕκλεισαΤοΠαραστατικό()
+            End If
+        End If
+
+    End Sub
+    Private Sub ΕγγραφήΣεTextΓιαΕκτύπωση()
+        Cursor.Current = Cursors.WaitCursor
+        On Error Resume Next
+        Dim iRow As Integer
+        iRow = 0
+        For iRow = 0 To ΠλήθοςΓραμμώνGet() - 1
+            If ΠλήθοςΓραμμώνGet() > 1 Then
+            Else
+                DetailsBindingSource.MoveFirst()
+            End If
+        Next
+        ' The receipt gets the gross text as shown, or 0 when the payment type is not 1.
+        If TextBoxΤρΠληρωμής.Text = 1 Then
+            TextBoxΕίσπραξη.Text = TextBoxΤελΑξία.Text
+        Else
+            TextBoxΕίσπραξη.Text = 0
+        End If
+        Cursor.Current = Cursors.Default
+
+    End Sub
+
+    Private Sub mm(ByVal Texts As String)
+        MsgBox(Texts)
+    End Sub
+
+End Class
