@@ -191,7 +191,7 @@ Partial Public Class FrmProd
     Private Sub ProdBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ProdBindingSource.PositionChanged
         ' PriceTextBox is bound to Prod1BindingSource, so that source is narrowed to the current
         ' code before the looked-up price overwrites the bound text.
-        Me.Prod1BindingSource.Filter = "Code=" & "'" & Me.ProdDataGrid.Item(Me.ProdDataGrid.CurrentRowIndex, 0) & "'"
+        Me.Prod1BindingSource.Filter = "Code=" & "'" & Me.ΚωδικόςΕπιλεγμένηςΓραμμήςGet() & "'"
         ΒάλεΤιμήΤιμοκαταλόγουΑνΕχει()
     End Sub
 

@@ -313,7 +313,7 @@ Namespace iPocketDataSetUtil
         Public Shared Function IsRunTime() As Boolean
             Dim asm As Global.System.Reflection.Assembly = GetType(Integer).Assembly
             If Not (asm Is Nothing) Then
-                If asm.FullName.ToUpper().EndsWith("969DB8053D3322AC") Then
+                If asm.FullName.ToUpper().EndsWith("969DB8053D3322AC") OrElse asm.FullName.ToUpper().EndsWith("B77A5C561934E089") Then
                     Return True
                 End If
             End If

@@ -1,0 +1,89 @@
+Imports Mono.Data.Sqlite
+
+''' <summary>
+''' Starts each test on a new day: iPocket.sdf beside iPocket.exe made from the schema and the sample
+''' office data, a clean \iPocket holding forms.txt, and the FTP client stand-in in \iFTPClient. The test
+''' then runs on a thread of its own, so the program's default forms are new for every test, and the
+''' program's message and input boxes are answered from Answers, their texts kept in Messages.
+''' </summary>
+Public Module Harness
+    Public ReadOnly Answers As New Queue(Of String)
+    Public ReadOnly Messages As New List(Of String)
+
+    Public Sub Answer(ParamArray answersInOrder() As String)
+        For Each a As String In answersInOrder
+            Answers.Enqueue(a)
+        Next
+    End Sub
+
+    Public Sub RunDay(ByVal test As Action)
+        Dim here As String = AppDomain.CurrentDomain.BaseDirectory
+        Dim db As String = Path.Combine(here, "iPocket.sdf")
+        File.Delete(db)
+        Using connection As New SqliteConnection("Data Source=" & db & ";Version=3")
+            connection.Open()
+            Using command As New SqliteCommand(File.ReadAllText(Path.Combine(here, "iPocket.sql")) & File.ReadAllText(Path.Combine(here, "office.sql")), connection)
+                command.ExecuteNonQuery()
+            End Using
+        End Using
+        For Each folder As String In {"/iPocket", "/iFTPClient"}
+            If Directory.Exists(folder) Then Directory.Delete(folder, True)
+            Directory.CreateDirectory(folder)
+        Next
+        File.Copy(Path.Combine(here, "forms.txt"), "/iPocket/forms.txt")
+        File.Copy(Path.Combine(here, "iFTPClient.exe"), "/iFTPClient/iFTPClient.exe")
+        Answers.Clear()
+        Messages.Clear()
+
+        Dim failure As Exception = Nothing
+        Dim ui As New Threading.Thread(
+            Sub()
+                Dim answering As New Timer() With {.Interval = 50}
+                AddHandler answering.Tick, AddressOf AnswerDialogs
+                answering.Start()
+                Try
+                    test()
+                Catch ex As Exception
+                    failure = ex
+                End Try
+                answering.Stop()
+                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                    f.Dispose()
+                Next
+            End Sub)
+        ui.SetApartmentState(Threading.ApartmentState.STA)
+        ui.Start()
+        ui.Join()
+        If failure IsNot Nothing Then Throw New Exception(failure.Message & " (messages: " & String.Join(" | ", Messages) & ")", failure)
+    End Sub
+
+    ''' <summary>Lets the program handle its pending window events.</summary>
+    Public Sub Pump()
+        For i As Integer = 1 To 5
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Next
+    End Sub
+
+    ''' <summary>A user's tap on a control: raises its Click event.</summary>
+    Public Sub Tap(ByVal control As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+        Pump()
+    End Sub
+
+    Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            Dim text As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dim buttons As List(Of Button) = f.Controls.OfType(Of Button).ToList()
+            If text IsNot Nothing Then
+                Messages.Add(CStr(text.GetValue(f)))
+                Dim wanted As String = If(buttons.Count = 1, "OK", If(Answers.Count > 0, Answers.Dequeue(), "No"))
+                buttons.First(Function(b) b.Text = wanted).PerformClick()
+            ElseIf f.GetType() Is GetType(Form) AndAlso buttons.Any(Function(b) b.Text = "OK") Then
+                Messages.Add(f.Controls.OfType(Of Label).First().Text)
+                f.Controls.OfType(Of TextBox).First().Text = If(Answers.Count > 0, Answers.Dequeue(), "")
+                buttons.First(Function(b) b.Text = "OK").PerformClick()
+            End If
+        Next
+    End Sub
+End Module
