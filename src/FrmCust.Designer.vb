@@ -138,7 +138,7 @@ Partial Class FrmCust
         Me.CustTableStyleDataGridTableStyle.GridColumnStyles.Add(Me.TelDataGridTextBoxColumn1)
         Me.CustTableStyleDataGridTableStyle.GridColumnStyles.Add(Me.TaxOfficeDataGridTextBoxColumn1)
         Me.CustTableStyleDataGridTableStyle.GridColumnStyles.Add(Me.ProfessDataGridTextBoxColumn1)
-        Me.CustTableStyleDataGridTableStyle.MappingName = "Cust"
+        Me.CustTableStyleDataGridTableStyle.MappingName = CType(Me.CustBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
         '
         'AggrGridTextBoxColumn1
         '
@@ -148,6 +148,7 @@ Partial Class FrmCust
         'YpoloipoDataGridTextBoxColumn1
         '
         Me.YpoloipoDataGridTextBoxColumn1.HeaderText = "Υπόλοιπο"
+        Me.YpoloipoDataGridTextBoxColumn1.MappingName = "Ypoloipo"
         '
         'PlafonDataGridTextBoxColumn1
         '

@@ -226,11 +226,16 @@ Public Class FrmCust
     ''' </summary>
     Private Sub ΓράψεΣτοLabel2ΤαΣτοιχείαΠελάτη()
         Dim CurrentRowIndex As Integer = CustDataGrid.CurrentRowIndex
-        Label2.Text = CustDataGrid.Item(CurrentRowIndex, 1).ToString
-        Label2.Text += ", " & CustDataGrid.Item(CurrentRowIndex, 2).ToString
-        Label2.Text += ", " & CustDataGrid.Item(CurrentRowIndex, 3).ToString
-        Label2.Text += ", " & CustDataGrid.Item(CurrentRowIndex, 8).ToString
-        Label2.Text += ", " & CustDataGrid.Item(CurrentRowIndex, 9).ToString
+        ' With no current row, as when the search matches no customer, the label is cleared.
+        Try
+            Label2.Text = CustDataGrid.Item(CurrentRowIndex, 1).ToString
+            Label2.Text += ", " & CustDataGrid.Item(CurrentRowIndex, 2).ToString
+            Label2.Text += ", " & CustDataGrid.Item(CurrentRowIndex, 3).ToString
+            Label2.Text += ", " & CustDataGrid.Item(CurrentRowIndex, 8).ToString
+            Label2.Text += ", " & CustDataGrid.Item(CurrentRowIndex, 9).ToString
+        Catch ex As Exception
+            Label2.Text = ""
+        End Try
     End Sub
 
     Private Sub CustBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CustBindingSource.PositionChanged

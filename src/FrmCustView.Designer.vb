@@ -138,7 +138,7 @@ Partial Class FrmCustView
         Me.CustTableStyleDataGridTableStyle.GridColumnStyles.Add(coTaxNoDataGridTextBoxColumn)
         Me.CustTableStyleDataGridTableStyle.GridColumnStyles.Add(YpoloipoDataGridTextBoxColumn)
         Me.CustTableStyleDataGridTableStyle.GridColumnStyles.Add(DromologioDataGridTextBoxColumn)
-        Me.CustTableStyleDataGridTableStyle.MappingName = "Cust"
+        Me.CustTableStyleDataGridTableStyle.MappingName = CType(Me.CustBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
         '
         'TextBox1
         '

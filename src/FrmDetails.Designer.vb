@@ -295,7 +295,7 @@ Partial Class FrmDetails
         Me.DetailsTableStyleDataGridTableStyle.GridColumnStyles.Add(HeaderIDDataGridTextBoxColumn)
         Me.DetailsTableStyleDataGridTableStyle.GridColumnStyles.Add(PayDataGridTextBoxColumn)
         Me.DetailsTableStyleDataGridTableStyle.GridColumnStyles.Add(Me.VATposostoDataGridTextBoxColumn1)
-        Me.DetailsTableStyleDataGridTableStyle.MappingName = "Details"
+        Me.DetailsTableStyleDataGridTableStyle.MappingName = CType(Me.DetailsBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
         '
         'VATposostoDataGridTextBoxColumn1
         '

@@ -111,7 +111,7 @@ Partial Class FrmHeaders
         Me.HeadersTableStyleDataGridTableStyle.GridColumnStyles.Add(idDataGridTextBoxColumn)
         Me.HeadersTableStyleDataGridTableStyle.GridColumnStyles.Add(Me.TotalEndDataGridTextBoxColumn)
         Me.HeadersTableStyleDataGridTableStyle.GridColumnStyles.Add(Me.PayDataGridTextBoxColumn)
-        Me.HeadersTableStyleDataGridTableStyle.MappingName = "Headers"
+        Me.HeadersTableStyleDataGridTableStyle.MappingName = CType(Me.HeadersBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
         '
         'PictureBox1
         '

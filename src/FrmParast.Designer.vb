@@ -87,7 +87,7 @@ Partial Class FrmParast
         Me.ParastTableStyleDataGridTableStyle.GridColumnStyles.Add(NumberDataGridTextBoxColumn)
         Me.ParastTableStyleDataGridTableStyle.GridColumnStyles.Add(Me.ProsimoDataGridTextBoxColumn1)
         Me.ParastTableStyleDataGridTableStyle.GridColumnStyles.Add(Me.ProsimoItemsDataGridTextBoxColumn1)
-        Me.ParastTableStyleDataGridTableStyle.MappingName = "Parast"
+        Me.ParastTableStyleDataGridTableStyle.MappingName = CType(Me.ParastBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
         '
         'ProsimoDataGridTextBoxColumn1
         '

@@ -115,7 +115,7 @@ Partial Class FrmProd
         Me.ProdTableStyleDataGridTableStyle.GridColumnStyles.Add(DataGridTextBoxColumn4)
         Me.ProdTableStyleDataGridTableStyle.GridColumnStyles.Add(Me.ArTajinomisisDataGridTextBoxColumn1)
         Me.ProdTableStyleDataGridTableStyle.GridColumnStyles.Add(Me.CustCodeDataGridTextBoxColumn1)
-        Me.ProdTableStyleDataGridTableStyle.MappingName = "Prod"
+        Me.ProdTableStyleDataGridTableStyle.MappingName = CType(Me.ProdBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
         '
         'YpolDataGridColumnStyleDataGridTextBoxColumn
         '

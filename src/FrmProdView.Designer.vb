@@ -157,7 +157,7 @@ Partial Class FrmProdView
         Me.ProdTableStyleDataGridTableStyle.GridColumnStyles.Add(ArTajinomisisDataGridTextBoxColumn)
         Me.ProdTableStyleDataGridTableStyle.GridColumnStyles.Add(CustCodeDataGridTextBoxColumn)
         Me.ProdTableStyleDataGridTableStyle.GridColumnStyles.Add(idDataGridTextBoxColumn)
-        Me.ProdTableStyleDataGridTableStyle.MappingName = "Prod"
+        Me.ProdTableStyleDataGridTableStyle.MappingName = CType(Me.ProdBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
         '
         'Label5
         '

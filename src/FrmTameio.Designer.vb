@@ -94,7 +94,7 @@ Partial Class FrmTameio
         Me.ΤαμείοTableStyleDataGridTableStyle.GridColumnStyles.Add(ΠλήθοςColumn)
         Me.ΤαμείοTableStyleDataGridTableStyle.GridColumnStyles.Add(ΑξίαΠαρασατατικώνColumn)
         Me.ΤαμείοTableStyleDataGridTableStyle.GridColumnStyles.Add(ΕισπράξειςColumn)
-        Me.ΤαμείοTableStyleDataGridTableStyle.MappingName = "Ταμείο"
+        Me.ΤαμείοTableStyleDataGridTableStyle.MappingName = CType(Me.ΤαμείοBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
         '
         'ParCodeColumn
         '

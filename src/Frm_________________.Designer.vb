@@ -163,7 +163,7 @@ Partial Class FrmΛίσταΠαραστατικών
         Me.ΛίσταΠαραστατικώνTableStyleDataGridTableStyle.GridColumnStyles.Add(idDataGridColumnStyleDataGridTextBoxColumn)
         Me.ΛίσταΠαραστατικώνTableStyleDataGridTableStyle.GridColumnStyles.Add(Me.idAddrDataGridColumnStyleDataGridTextBoxColumn)
         Me.ΛίσταΠαραστατικώνTableStyleDataGridTableStyle.GridColumnStyles.Add(Me.SalesManDataGridTextBoxColumn1)
-        Me.ΛίσταΠαραστατικώνTableStyleDataGridTableStyle.MappingName = "ΛίσταΠαραστατικών"
+        Me.ΛίσταΠαραστατικώνTableStyleDataGridTableStyle.MappingName = CType(Me.ΛίσταΠαραστατικώνBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
         '
         'idAddrDataGridColumnStyleDataGridTextBoxColumn
         '

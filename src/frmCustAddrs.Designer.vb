@@ -115,7 +115,7 @@ Partial Class frmCustAddrs
         Me.CustAddrsTableStyleDataGridTableStyle.GridColumnStyles.Add(ProfesDataGridTextBoxColumn)
         Me.CustAddrsTableStyleDataGridTableStyle.GridColumnStyles.Add(CustCodeDataGridTextBoxColumn)
         Me.CustAddrsTableStyleDataGridTableStyle.GridColumnStyles.Add(IdDataGridTextBoxColumn)
-        Me.CustAddrsTableStyleDataGridTableStyle.MappingName = "CustAddrs"
+        Me.CustAddrsTableStyleDataGridTableStyle.MappingName = CType(Me.CustAddrsBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
         '
         'CustAddrsTableAdapter
         '

@@ -163,7 +163,7 @@ Partial Class ftpTest
         Me.HeadersTableStyleDataGridTableStyle.GridColumnStyles.Add(DataGridTextBoxColumn9)
         Me.HeadersTableStyleDataGridTableStyle.GridColumnStyles.Add(DataGridTextBoxColumn6)
         Me.HeadersTableStyleDataGridTableStyle.GridColumnStyles.Add(DataGridTextBoxColumn4)
-        Me.HeadersTableStyleDataGridTableStyle.MappingName = "Headers"
+        Me.HeadersTableStyleDataGridTableStyle.MappingName = CType(Me.HeadersBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
         '
         'Button2
         '
@@ -230,7 +230,7 @@ Partial Class ftpTest
         Me.Details4ExportTableStyleDataGridTableStyle.GridColumnStyles.Add(DataGridTextBoxColumn28)
         Me.Details4ExportTableStyleDataGridTableStyle.GridColumnStyles.Add(DataGridTextBoxColumn29)
         Me.Details4ExportTableStyleDataGridTableStyle.GridColumnStyles.Add(DataGridTextBoxColumn30)
-        Me.Details4ExportTableStyleDataGridTableStyle.MappingName = "Details4Export"
+        Me.Details4ExportTableStyleDataGridTableStyle.MappingName = CType(Me.Details4ExportBindingSource, System.ComponentModel.ITypedList).GetListName(Nothing)
         '
         'DataGridTextBoxColumn24
         '
