@@ -201,8 +201,6 @@ Partial Class FrmCust
         '
         'Cust_CustAddrsBindingSource
         '
-        Me.Cust_CustAddrsBindingSource.DataSource = Me.CustBindingSource
-        '
         'PictureBox1
         '
         Me.PictureBox1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)

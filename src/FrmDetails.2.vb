@@ -126,6 +126,12 @@ Partial Public Class FrmDetails
         If DesignerUtil.IsRunTime Then
             Me.DetailsTableAdapter.FillBy_ΓιαGridακι(Me.IPocketDataSet.Details)
         End If
+        ' A bound field follows its row only once its window exists, and a page makes its fields'
+        ' windows when it is first shown, so each page is shown once here.
+        For Each Σελίδα As TabPage In TabControl1.TabPages
+            TabControl1.SelectedTab = Σελίδα
+        Next
+        TabControl1.SelectedIndex = 0
         Cursor.Current = Cursors.Default
     End Sub
 
@@ -138,8 +144,9 @@ Partial Public Class FrmDetails
     Sub ΚλήσηΛίσταςΕιδώνΓιαΕπιλογήΣεΠαραστατικό()
 
         Cursor.Current = Cursors.WaitCursor
-        ' A blank row is added and the grid focused before the product list opens.
+        ' A blank row is added, made current, and the grid focused before the product list opens.
         DetailsBindingSource.AddNew()
+        DetailsBindingSource.MoveLast()
         DetailsDataGrid.Focus()
         FrmProd.Show()
         FrmProd.PictureBox1.Visible = True

@@ -593,7 +593,7 @@ Partial Class FrmDetails
         '
         'ProdCodeTextBox
         '
-        Me.ProdCodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "ProdCode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ProdCodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "ProdCode", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged) With {.FormattingEnabled = True})
         Me.ProdCodeTextBox.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
         Me.ProdCodeTextBox.Location = New System.Drawing.Point(0, 2)
         Me.ProdCodeTextBox.Name = "ProdCodeTextBox"
@@ -602,7 +602,7 @@ Partial Class FrmDetails
         '
         'DescrTextBox
         '
-        Me.DescrTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "Descr", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DescrTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "Descr", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged) With {.FormattingEnabled = True})
         Me.DescrTextBox.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
         Me.DescrTextBox.Location = New System.Drawing.Point(68, 2)
         Me.DescrTextBox.Name = "DescrTextBox"
@@ -619,7 +619,7 @@ Partial Class FrmDetails
         '
         'IdTextBox
         '
-        Me.IdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "id", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.IdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "id", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged) With {.FormattingEnabled = True})
         Me.IdTextBox.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
         Me.IdTextBox.Location = New System.Drawing.Point(53, 23)
         Me.IdTextBox.Name = "IdTextBox"
@@ -636,7 +636,7 @@ Partial Class FrmDetails
         '
         'HeaderIDTextBox
         '
-        Me.HeaderIDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "HeaderID", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.HeaderIDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "HeaderID", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged) With {.FormattingEnabled = True})
         Me.HeaderIDTextBox.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
         Me.HeaderIDTextBox.Location = New System.Drawing.Point(170, 23)
         Me.HeaderIDTextBox.Name = "HeaderIDTextBox"
@@ -653,7 +653,7 @@ Partial Class FrmDetails
         '
         'QuantityTextBox
         '
-        Me.QuantityTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "Quantity", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.QuantityTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "Quantity", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged) With {.FormattingEnabled = True})
         Me.QuantityTextBox.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
         Me.QuantityTextBox.Location = New System.Drawing.Point(53, 44)
         Me.QuantityTextBox.Name = "QuantityTextBox"
@@ -670,7 +670,7 @@ Partial Class FrmDetails
         '
         'PriceTextBox
         '
-        Me.PriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "Price", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.PriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "Price", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged) With {.FormattingEnabled = True})
         Me.PriceTextBox.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
         Me.PriceTextBox.Location = New System.Drawing.Point(170, 44)
         Me.PriceTextBox.Name = "PriceTextBox"
@@ -687,7 +687,7 @@ Partial Class FrmDetails
         '
         'DiscountTextBox
         '
-        Me.DiscountTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "Discount", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.DiscountTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "Discount", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged) With {.FormattingEnabled = True})
         Me.DiscountTextBox.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
         Me.DiscountTextBox.Location = New System.Drawing.Point(53, 65)
         Me.DiscountTextBox.Name = "DiscountTextBox"
@@ -704,7 +704,7 @@ Partial Class FrmDetails
         '
         'VATPosostoTextBox
         '
-        Me.VATPosostoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "VATpososto", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.VATPosostoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "VATpososto", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged) With {.FormattingEnabled = True})
         Me.VATPosostoTextBox.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
         Me.VATPosostoTextBox.Location = New System.Drawing.Point(170, 65)
         Me.VATPosostoTextBox.Name = "VATPosostoTextBox"
@@ -721,7 +721,7 @@ Partial Class FrmDetails
         '
         'TotalTextBox
         '
-        Me.TotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "Total", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.TotalTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "Total", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged) With {.FormattingEnabled = True})
         Me.TotalTextBox.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
         Me.TotalTextBox.Location = New System.Drawing.Point(53, 86)
         Me.TotalTextBox.Name = "TotalTextBox"
@@ -738,7 +738,7 @@ Partial Class FrmDetails
         '
         'TotalVATTextBox
         '
-        Me.TotalVATTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "TotalVAT", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.TotalVATTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "TotalVAT", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged) With {.FormattingEnabled = True})
         Me.TotalVATTextBox.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
         Me.TotalVATTextBox.Location = New System.Drawing.Point(170, 86)
         Me.TotalVATTextBox.Name = "TotalVATTextBox"
@@ -755,7 +755,7 @@ Partial Class FrmDetails
         '
         'TotalENDTextBox
         '
-        Me.TotalENDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "TotalEND", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.TotalENDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DetailsBindingSource, "TotalEND", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged) With {.FormattingEnabled = True})
         Me.TotalENDTextBox.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
         Me.TotalENDTextBox.Location = New System.Drawing.Point(53, 107)
         Me.TotalENDTextBox.Name = "TotalENDTextBox"

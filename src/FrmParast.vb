@@ -102,6 +102,7 @@ Public Class FrmParast
             .Show()
             .ΚατάστασηΕπικεφαλίδας.Text = "Νέο παραστατικό"
             .HeadersBindingSource.AddNew()
+            .HeadersBindingSource.MoveLast()
             .ΚλήσηΛίσταςΕιδώνΓιαΕπιλογήΣεΠαραστατικό()
             .TextBoxΤρΠληρωμής.Text = FrmCust.ΚωδικόςΤρόπουΠληρωμής
             .TabPage1.Show()

@@ -315,8 +315,12 @@ Public Class FrmProdΕπιλεγμένο
         Catch ex As Exception
             ΤιμήTextBox5.Text = 0
         End Try
-        ΕκπτωσηΕυρωTextBox7.Text = ΠοσότηταTextBox4.Text * ΤιμήTextBox5.Text * ΕκπτωσηTextBox6.Text / 100
-        ΑξίαTextBox8.Text = ΠοσότηταTextBox4.Text * ΤιμήTextBox5.Text - ΕκπτωσηΕυρωTextBox7.Text
+        ' As for the quantity, a box that is empty or not a number yet leaves the results as they were.
+        Try
+            ΕκπτωσηΕυρωTextBox7.Text = ΠοσότηταTextBox4.Text * ΤιμήTextBox5.Text * ΕκπτωσηTextBox6.Text / 100
+            ΑξίαTextBox8.Text = ΠοσότηταTextBox4.Text * ΤιμήTextBox5.Text - ΕκπτωσηΕυρωTextBox7.Text
+        Catch ex As Exception
+        End Try
 
     End Sub
 
@@ -351,8 +355,11 @@ Public Class FrmProdΕπιλεγμένο
         Catch ex As Exception
             ΕκπτωσηTextBox6.Text = 0
         End Try
-        ΕκπτωσηΕυρωTextBox7.Text = ΠοσότηταTextBox4.Text * ΤιμήTextBox5.Text * ΕκπτωσηTextBox6.Text / 100
-        ΑξίαTextBox8.Text = ΠοσότηταTextBox4.Text * ΤιμήTextBox5.Text - ΕκπτωσηΕυρωTextBox7.Text
+        Try
+            ΕκπτωσηΕυρωTextBox7.Text = ΠοσότηταTextBox4.Text * ΤιμήTextBox5.Text * ΕκπτωσηTextBox6.Text / 100
+            ΑξίαTextBox8.Text = ΠοσότηταTextBox4.Text * ΤιμήTextBox5.Text - ΕκπτωσηΕυρωTextBox7.Text
+        Catch ex As Exception
+        End Try
     End Sub
 
     Private Sub ΕκπτωσηTextBox6_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles ΕκπτωσηTextBox6.Validated

@@ -113,7 +113,7 @@ Namespace iPocketDataSetTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [Headers] ([ParCode], [ParNo], [Date], [CustCode], [SalesMan], [Agrem"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [Headers] ([ParCode], [ParNo], [Date], [CustCode], [SalesMan], [Agreem"& _ 
                 "ent], [idAddrr], [Total], [TotalEnd], [TotalVat], [Pay]) VALUES (@p1, @p2, @p3, "& _ 
                 "@p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
