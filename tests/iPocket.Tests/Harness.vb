@@ -1,10 +1,13 @@
 Imports Mono.Data.Sqlite
 
+' The tests share the database, \iPocket and the display, so they run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Starts each test on a new day: iPocket.sdf beside iPocket.exe made from the schema and the sample
-''' office data, a clean \iPocket holding forms.txt, and the FTP client stand-in in \iFTPClient. The test
-''' then runs on a thread of its own, so the program's default forms are new for every test, and the
-''' program's message and input boxes are answered from Answers, their texts kept in Messages.
+''' office data, a clean \iPocket holding forms.txt, and the FTP client stand-in in \iFTPClient. The
+''' program then runs on a thread of its own, so its default forms are new, and its message and input
+''' boxes are answered from Answers, their texts kept in Messages.
 ''' </summary>
 Public Module Harness
     Public ReadOnly Answers As New Queue(Of String)
@@ -32,9 +35,13 @@ Public Module Harness
         Next
         File.Copy(Path.Combine(here, "forms.txt"), "/iPocket/forms.txt")
         File.Copy(Path.Combine(here, "iFTPClient.exe"), "/iFTPClient/iFTPClient.exe")
+        RunProgram(test)
+    End Sub
+
+    ''' <summary>Runs the program on a thread of its own, with new default forms, as after a restart.</summary>
+    Public Sub RunProgram(ByVal test As Action)
         Answers.Clear()
         Messages.Clear()
-
         Dim failure As Exception = Nothing
         Dim ui As New Threading.Thread(
             Sub()
@@ -59,9 +66,9 @@ Public Module Harness
 
     ''' <summary>Lets the program handle its pending window events.</summary>
     Public Sub Pump()
-        For i As Integer = 1 To 5
+        For i As Integer = 1 To 10
             Application.DoEvents()
-            Threading.Thread.Sleep(20)
+            Threading.Thread.Sleep(30)
         Next
     End Sub
 
@@ -70,6 +77,25 @@ Public Module Harness
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
         Pump()
     End Sub
+
+    ''' <summary>Typing into a text box.</summary>
+    Public Sub Type(ByVal box As Control, ByVal text As String)
+        box.Text = text
+        Pump()
+    End Sub
+
+    ''' <summary>Runs a query on iPocket.sdf and gives its first row's values.</summary>
+    Public Function Row(ByVal sql As String) As Object()
+        Using connection As New SqliteConnection("Data Source=" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "iPocket.sdf") & ";Version=3")
+            connection.Open()
+            Using reader As SqliteDataReader = New SqliteCommand(sql, connection).ExecuteReader()
+                If Not reader.Read() Then Return Nothing
+                Dim values(reader.FieldCount - 1) As Object
+                reader.GetValues(values)
+                Return values
+            End Using
+        End Using
+    End Function
 
     Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()

@@ -1,0 +1,41 @@
+Imports iPocket.My.MyProject
+
+Public Class SalesDocumentTests
+    <Fact>
+    Public Sub InvoiceIsSavedPrintedAndPostedToStockAndBalance()
+        RunDay(Sub()
+                   Forms.Form1.Show()
+                   Pump()
+                   ChooseParameters("ASCII αρχείο 1253", "COM3", "από το 1ο")
+                   StartDocument("Παπαδόπουλος", 1, "TDA")
+                   AddLine("5201", "3")
+                   ' The customer's price list gives 0.45 instead of the list price 0.50.
+                   Assert.Equal("1.35", Forms.FrmProdΕπιλεγμένο.ΑξίαTextBox8.Text)
+                   AddAnotherLine("6101", "2", "10")
+                   Assert.Equal(2, Forms.FrmDetails.DetailsBindingSource.Count)
+                   Assert.Equal("2.79", Forms.FrmDetails.TextBoxΚαθΑξία.Text)
+                   Assert.Equal("0.51", Forms.FrmDetails.TextBoxΦΠΑ.Text)
+                   Assert.Equal("3.30", Forms.FrmDetails.TextBoxΤελΑξία.Text)
+                   SaveDocument()
+                   ' Cash: the whole value is received, until Έλαβα records a part of it.
+                   Assert.Equal("3.30", Forms.FrmDetails.TextBoxΕίσπραξη.Text)
+                   Answer("2")
+                   Tap(Forms.FrmDetails.ΕλαβαButton)
+                   Assert.Equal("151.3", Forms.FrmDetails.TextBoxΝέοΥπόλ.Text)
+                   PrintDocument()
+               End Sub)
+        Assert.Equal({"TDA", 101L, "C001", 2L, 2.79, 3.3, 0.51, 2.0}, Row("SELECT ParCode, ParNo, CustCode, idAddrr, round(Total, 2), round(TotalEnd, 2), round(TotalVat, 2), round(Pay, 2) FROM Headers"))
+        Assert.Equal({2L, 1L, 3.0, 0.45, 1.35, 2.0, 0.8, 10.0, 1.44}, Row("SELECT count(*), min(HeaderID), sum(Quantity * (ProdCode = '5201')), sum(Price * (ProdCode = '5201')), round(sum(Total * (ProdCode = '5201')), 2), sum(Quantity * (ProdCode = '6101')), round(sum(Price * (ProdCode = '6101')), 2), sum(Discount * (ProdCode = '6101')), round(sum(Total * (ProdCode = '6101')), 2) FROM Details"))
+        Assert.Equal("101", Row("SELECT Number FROM Parast WHERE Code = 'TDA'")(0))
+        Assert.Equal({97.0, 198.0}, Row("SELECT (SELECT round(Ypoloipo, 2) FROM Prod WHERE Code = '5201' AND CustCode = '0'), (SELECT round(Ypoloipo, 2) FROM Prod WHERE Code = '6101' AND CustCode = '0')"))
+        Assert.Equal(151.3, Math.Round(CDbl(Row("SELECT Ypoloipo FROM Cust WHERE Code = 'C001'")(0)), 2))
+        Dim invoice As String = File.ReadAllText("/iPocket/Invoice.txt")
+        Assert.Contains("Τιμολόγιο - Δελτίο Αποστολής", invoice)
+        Assert.Contains("TDA  Αρ. 101", invoice)
+        Assert.Contains("Παπαδόπουλος Γεώργιος", invoice)
+        Assert.Contains("Παράδοση: Αποθήκη", invoice)
+        Assert.Contains("5201   Νερό 1,5 λίτρο           ΤΕΜ  3.00     0.45", invoice)
+        Assert.Contains("Τελική αξία:       3.30", invoice)
+        Assert.Equal(invoice & Environment.NewLine, File.ReadAllText("/iPocket/Com.txt"))
+    End Sub
+End Class
