@@ -9,7 +9,10 @@ Public Class CustEditViewDialog
             defaultInstance = New CustEditViewDialog
             ' Bound once only; later calls keep this first list and copy just the caller's
             ' Position.
-            defaultInstance.CustBindingSource.DataSource = bindingSource
+            ' Shown over the caller's own list, which takes this source's filter, so the caller's
+            ' filter is set here first.
+            defaultInstance.CustBindingSource.Filter = bindingSource.Filter
+            defaultInstance.CustBindingSource.DataSource = bindingSource.List
         End If
         defaultInstance.CodeTextBox.Focus()
         defaultInstance.AutoScrollPosition = New Point(0, 0)

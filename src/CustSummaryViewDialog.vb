@@ -46,7 +46,10 @@ Public Class CustSummaryViewDialog
             defaultInstance = New CustSummaryViewDialog()
             ' The data source is attached only on first creation; later calls just move the
             ' position.
-            defaultInstance.CustBindingSource.DataSource = bindingSource
+            ' Shown over the caller's own list, which takes this source's filter, so the caller's
+            ' filter is set here first.
+            defaultInstance.CustBindingSource.Filter = bindingSource.Filter
+            defaultInstance.CustBindingSource.DataSource = bindingSource.List
         End If
         defaultInstance.AutoScrollPosition = New Point(0, 0)
         defaultInstance.CustBindingSource.Position = bindingSource.Position

@@ -43,7 +43,10 @@ Public Class ProdSummaryViewDialog
 
             ' Bound on the first call only; later callers must pass the same list, since only
             ' Position is copied.
-            defaultInstance.ProdBindingSource.DataSource = bindingSource
+            ' Shown over the caller's own list, which takes this source's filter, so the caller's
+            ' filter is set here first.
+            defaultInstance.ProdBindingSource.Filter = bindingSource.Filter
+            defaultInstance.ProdBindingSource.DataSource = bindingSource.List
 
         End If
         defaultInstance.AutoScrollPosition = New System.Drawing.Point(0, 0)
