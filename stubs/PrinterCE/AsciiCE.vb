@@ -6,20 +6,20 @@ Namespace FieldSoftware.PrinterCE_NetCF
 
     Public Class AsciiCE
 
-        Private Port As System.IO.FileStream
+        Private Port As String
 
         Public Sub New(ByVal key As String)
         End Sub
 
         ''' <summary>
-        ''' Opens the port's file, emptied, so that it holds this print job only.
+        ''' Empties the port's file, so that it holds this print job only.
         ''' </summary>
         Public Sub SelectPort(ByVal index As Integer)
-            ClosePort()
             Dim Folder As String = Environment.GetEnvironmentVariable("IPOCKET_PRINTER_DIR")
             If String.IsNullOrEmpty(Folder) Then Folder = "\iPocket\Printer"
             System.IO.Directory.CreateDirectory(Folder)
-            Port = New System.IO.FileStream(System.IO.Path.Combine(Folder, "PORT" & index & ".prn"), System.IO.FileMode.Create, System.IO.FileAccess.Write, System.IO.FileShare.Read)
+            Port = System.IO.Path.Combine(Folder, "PORT" & index & ".prn")
+            System.IO.File.WriteAllBytes(Port, New Byte() {})
         End Sub
 
         ''' <summary>
@@ -44,7 +44,6 @@ Namespace FieldSoftware.PrinterCE_NetCF
         End Sub
 
         Public Sub ClosePort()
-            If Port IsNot Nothing Then Port.Close()
             Port = Nothing
         End Sub
 
@@ -52,10 +51,12 @@ Namespace FieldSoftware.PrinterCE_NetCF
             ClosePort()
         End Sub
 
-        ' Flushed at once, so the file shows what was sent while the port is still open.
+        ' Each send is appended and the file closed at once, so it shows what was sent while the port
+        ' is still selected, and a port left open holds nothing back.
         Private Sub Send(ByVal Bytes() As Byte)
-            Port.Write(Bytes, 0, Bytes.Length)
-            Port.Flush()
+            Using File As New System.IO.FileStream(Port, System.IO.FileMode.Append)
+                File.Write(Bytes, 0, Bytes.Length)
+            End Using
         End Sub
 
     End Class

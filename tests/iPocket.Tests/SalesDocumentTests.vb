@@ -39,3 +39,51 @@ Public Class SalesDocumentTests
         Assert.Equal(invoice & Environment.NewLine, File.ReadAllText("/iPocket/Com.txt"))
     End Sub
 End Class
+
+Public Class CashSummaryTests
+    <Fact>
+    Public Sub SummaryHasOneRowPerDocumentCodeWithCountValueAndReceipts()
+        RunDay(Sub()
+                   Forms.Form1.Show()
+                   Pump()
+                   ChooseParameters("Καμμία", "COM1", "από το 1ο")
+                   IssueDocument("C001", "TDA", "5201", "2")
+                   IssueDocument("C002", "APL", "6102", "10")
+                   IssueDocument("C004", "TDA", "5202", "1")
+                   Tap(Forms.Form1.PictureBox4)
+                   With Forms.FrmTameio
+                       Dim rows = Enumerable.Range(0, .ΤαμείοBindingSource.Count).Select(Function(i) String.Join(" ", Enumerable.Range(0, 4).Select(Function(c) .ΤαμείοDataGrid.Item(i, c).ToString())))
+                       Assert.Equal({"APL 1 8.61 0", "TDA 2 2.38 2.38"}, rows.OrderBy(Function(r) r))
+                   End With
+               End Sub)
+    End Sub
+End Class
+
+Public Class RemoveAndDropTests
+    <Fact>
+    Public Sub RemovedLineGivesItsStockBackAndDroppedDocumentsLeaveNoRows()
+        RunDay(Sub()
+                   Forms.Form1.Show()
+                   Pump()
+                   ChooseParameters("Καμμία", "COM1", "από το 1ο")
+                   StartDocument("C001", 0, "TDA")
+                   AddLine("5201", "3")
+                   AddAnotherLine("6101", "2")
+                   Assert.Equal(198.0, Forms.FrmProd.ΥπόλοιποΕπιλεγμένηςΓραμμήςGet())
+                   Forms.FrmDetails.DetailsBindingSource.Position = 1
+                   Tap(Forms.FrmDetails.Button1)
+                   Assert.Equal(200.0, Forms.FrmProd.ΥπόλοιποΕπιλεγμένηςΓραμμήςGet())
+                   Assert.Equal(1, Forms.FrmDetails.DetailsBindingSource.Count)
+                   Assert.Equal("1.53", Forms.FrmDetails.TextBoxΤελΑξία.Text)
+                   Answer("No")
+                   Tap(Forms.FrmDetails.PictureBox2)
+                   Assert.False(Forms.FrmDetails.Visible)
+                   Assert.Equal({0L, 0L}, Row("SELECT (SELECT count(*) FROM Headers), (SELECT count(*) FROM Details)"))
+                   StartDocument("C002", 0, "APL")
+                   AddLine("6102", "1")
+                   Tap(Forms.FrmDetails.PictureBox3)
+                   Assert.False(Forms.FrmDetails.Visible)
+               End Sub)
+        Assert.Equal({0L, 0L}, Row("SELECT (SELECT count(*) FROM Headers), (SELECT count(*) FROM Details)"))
+    End Sub
+End Class

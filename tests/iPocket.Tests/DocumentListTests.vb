@@ -1,0 +1,45 @@
+Imports iPocket.My.MyProject
+
+Public Class DocumentListTests
+    ''' <summary>Λίστα παραστατικών, with the row of the given document number tapped.</summary>
+    Private Shared Sub OpenListAt(ByVal parNo As Integer)
+        Forms.Form1.MenuItem4.PerformClick()
+        Pump()
+        With Forms.FrmΛίσταΠαραστατικών
+            .ΛίσταΠαραστατικώνBindingSource.Position = .ΛίσταΠαραστατικώνBindingSource.Find("ParNo", parNo)
+            Tap(.ΛίσταΠαραστατικώνDataGrid)
+        End With
+    End Sub
+
+    <Fact>
+    Public Sub ListedDocumentOpensReprintsWithItsOwnNumberAndIsCancelled()
+        RunDay(Sub()
+                   Forms.Form1.Show()
+                   Pump()
+                   ChooseParameters("ASCII αρχείο 1253", "COM1", "από το 1ο")
+                   IssueDocument("C001", "TDA", "5201", "3", "6101", "2")
+                   IssueDocument("C002", "TDA", "5202", "1")
+                   OpenListAt(101)
+                   Tap(Forms.FrmΛίσταΠαραστατικών.Button4)
+                   Assert.Equal(3, Forms.FrmDetails.TabControl1.SelectedIndex)
+                   Assert.Equal("3.49", Forms.FrmDetails.TextBoxΤελΑξία.Text)
+                   OpenListAt(101)
+                   Answer("Yes", "Yes")
+                   Tap(Forms.FrmΛίσταΠαραστατικών.PictureBox3)
+                   Dim reprint As String = File.ReadAllText("/iPocket/Invoice.txt")
+                   Assert.Contains("TDA  Αρ. 101", reprint)
+                   Assert.Contains("Παπαδόπουλος Γεώργιος", reprint)
+                   Assert.Contains("Τελική αξία:       3.49", reprint)
+                   OpenListAt(101)
+                   Answer("Yes", "Yes")
+                   Tap(Forms.FrmΛίσταΠαραστατικών.PictureBox1)
+                   Dim cancellation As String = File.ReadAllText("/iPocket/Invoice.txt")
+                   Assert.Contains("Ακρωτικό σημείωμα", cancellation)
+                   Assert.Contains("AKY  Αρ. 1 ", cancellation)
+                   Assert.Contains("5201   Νερό 1,5 λίτρο           ΤΕΜ  -3.00", cancellation)
+                   Assert.Contains("Τελική αξία:       -3.49", cancellation)
+                   Assert.Equal(cancellation & Environment.NewLine, File.ReadAllText("/iPocket/Com.txt"))
+               End Sub)
+        Assert.Equal({"102", "1"}, {Row("SELECT Number FROM Parast WHERE Code = 'TDA'")(0), Row("SELECT Number FROM Parast WHERE Code = 'AKY'")(0)})
+    End Sub
+End Class
