@@ -86,8 +86,10 @@ Partial Public Class FrmDetails
 
     Private Sub FrmDetails_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
 
-        ' With header id 0 the filter is left as it was, not cleared.
+        ' With header id 0 the filter is left as it was, not cleared. The first row is made current
+        ' first, so that the current row is still in the list that the filter leaves.
         If HeaderIDTextBoxGet() <> 0 Then
+            DetailsBindingSource.MoveFirst()
             DetailsBindingSource.Filter = "HeaderId = " & HeaderIDTextBoxGet()
         End If
         TabPage2.Hide()

@@ -49,6 +49,7 @@ Public Class FrmΛίσταΠαραστατικών
 
         FrmDetails.Show()
 
+        FrmDetails.DetailsBindingSource.MoveFirst()
         FrmDetails.DetailsBindingSource.Filter = "HeaderID=" & MyPublicIdHeader
         FrmDetails.IdTextBox1.Text = MyPublicIdHeader
 
