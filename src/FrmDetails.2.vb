@@ -86,15 +86,25 @@ Partial Public Class FrmDetails
 
     Private Sub FrmDetails_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
 
-        ' With header id 0 the filter is left as it was, not cleared. The first row is made current
-        ' first, so that the current row is still in the list that the filter leaves.
+        ' With header id 0 the filter is left as it was, not cleared.
         If HeaderIDTextBoxGet() <> 0 Then
-            DetailsBindingSource.MoveFirst()
-            DetailsBindingSource.Filter = "HeaderId = " & HeaderIDTextBoxGet()
+            ΔείξεΤιςΓραμμέςΤουΠαραστατικού(HeaderIDTextBoxGet())
         End If
         TabPage2.Hide()
         TabPage3.Hide()
         Label9.Text = FrmCust.ΕπωνυμίαΠελάτη() & vbNewLine & "Σύνολα παραστατικού:"
+    End Sub
+
+    ''' <summary>
+    ''' Shows the lines of one document. Under Mono a filter that leaves the current position past
+    ''' the end of the list makes the bound fields stop following the rows, so they are held while
+    ''' it changes and then refreshed from the row that is current after it.
+    ''' </summary>
+    Sub ΔείξεΤιςΓραμμέςΤουΠαραστατικού(ByVal idHeader As Integer)
+        DetailsBindingSource.SuspendBinding()
+        DetailsBindingSource.Filter = "HeaderId = " & idHeader
+        DetailsBindingSource.ResumeBinding()
+        DetailsBindingSource.ResetBindings(False)
     End Sub
 
     Private Sub FrmDetails_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus
@@ -351,6 +361,9 @@ Partial Public Class FrmDetails
         Else
             TextBoxΕίσπραξη.Text = 0
         End If
+        ' The new balance follows the totals too, not only a change of the receipt, which on credit
+        ' stays 0.
+        ΕνημέρωσηΝέουΥπολοίπουΣταΣύνολα()
 
         Cursor.Current = Cursors.Default
 

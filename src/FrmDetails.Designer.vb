@@ -566,6 +566,9 @@ Partial Class FrmDetails
         '
         'TabPage3
         '
+        ' The line fields write to the current row as they change, since Mono writes bound fields
+        ' back only then; FormattingEnabled is set again because Mono's Binding ignores the flag
+        ' given to its constructor, and without it a blank field stops the row from being shown.
         Me.TabPage3.Controls.Add(Me.HeaderIDTextBox)
         Me.TabPage3.Controls.Add(Me.HeaderIDLabel)
         Me.TabPage3.Controls.Add(Me.IdTextBox)

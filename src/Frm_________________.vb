@@ -49,8 +49,7 @@ Public Class FrmΛίσταΠαραστατικών
 
         FrmDetails.Show()
 
-        FrmDetails.DetailsBindingSource.MoveFirst()
-        FrmDetails.DetailsBindingSource.Filter = "HeaderID=" & MyPublicIdHeader
+        FrmDetails.ΔείξεΤιςΓραμμέςΤουΠαραστατικού(MyPublicIdHeader)
         FrmDetails.IdTextBox1.Text = MyPublicIdHeader
 
         FrmDetails.TabControl1.SelectedIndex = 3

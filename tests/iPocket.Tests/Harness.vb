@@ -43,6 +43,9 @@ Public Module Harness
         Answers.Clear()
         Messages.Clear()
         Dim failure As Exception = Nothing
+        ' An exception that a window event lets through fails the test.
+        Dim unhandled As Threading.ThreadExceptionEventHandler = Sub(sender, e) failure = If(failure, e.Exception)
+        AddHandler Application.ThreadException, unhandled
         Dim ui As New Threading.Thread(
             Sub()
                 Dim answering As New Timer() With {.Interval = 50}
@@ -61,6 +64,7 @@ Public Module Harness
         ui.SetApartmentState(Threading.ApartmentState.STA)
         ui.Start()
         ui.Join()
+        RemoveHandler Application.ThreadException, unhandled
         If failure IsNot Nothing Then Throw New Exception(failure.Message & " (messages: " & String.Join(" | ", Messages) & ")", failure)
     End Sub
 

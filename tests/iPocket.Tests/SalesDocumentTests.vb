@@ -87,3 +87,66 @@ Public Class RemoveAndDropTests
         Assert.Equal({0L, 0L}, Row("SELECT (SELECT count(*) FROM Headers), (SELECT count(*) FROM Details)"))
     End Sub
 End Class
+
+Public Class PlafondAndSearchTests
+    <Fact>
+    Public Sub OverThePlafondModeTwoForcesCashAndModeOneOnlyWarns()
+        RunDay(Sub()
+                   Forms.Form1.Show()
+                   Pump()
+                   ChooseParameters("Καμμία", "COM1", "από το 1ο")
+                   StartDocument("C003", 0, "TDA")
+                   AddLine("6102", "1")
+                   With Forms.FrmDetails
+                       Assert.Equal("Προσοχή, υπέρβαση πλαφόν! Επιτρέπεται μόνο μετρητά.", .TextBoxΜήνυμα.Text)
+                       Assert.Equal("1", .TextBoxΤρΠληρωμής.Text)
+                       Assert.False(.PictureBox5.Visible)
+                   End With
+                   Answer("No")
+                   Tap(Forms.FrmDetails.PictureBox2)
+                   ' A customer without delivery addresses goes straight to the document types.
+                   Tap(Forms.Form1.PictureBox1)
+                   Type(Forms.FrmCust.TextBox1, "C002")
+                   Tap(Forms.FrmCust.PictureBox1)
+                   Assert.True(Forms.FrmParast.Visible)
+                   Forms.FrmParast.ParastBindingSource.Position = 0
+                   Tap(Forms.FrmParast.PictureBox1)
+                   AddLine("5202", "1")
+                   SaveDocument()
+                   With Forms.FrmDetails
+                       Assert.Equal("Προσοχή, προειδοποίηση υπέρβασης πλαφόν!", .TextBoxΜήνυμα.Text)
+                       Assert.Equal("99", .TextBoxΤρΠληρωμής.Text)
+                       Assert.Equal("801.36", .TextBoxΝέοΥπόλ.Text)
+                       Assert.True(.PictureBox5.Visible)
+                       Tap(.PictureBox5)
+                       Assert.Equal("Μετρητά", .TextBoxΤρΠληρωμήςΠεριγραφή.Text)
+                       Assert.Equal("1.36", .TextBoxΕίσπραξη.Text)
+                       Assert.Equal("800", .TextBoxΝέοΥπόλ.Text)
+                   End With
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ProductSearchWaitsForTheChosenDigit()
+        RunDay(Sub()
+                   Forms.Form1.Show()
+                   Pump()
+                   ChooseParameters("Καμμία", "COM1", "από το 3ο")
+                   StartDocument("C004", 0, "APL")
+                   Type(Forms.FrmProd.TextBox1, "52")
+                   Assert.Equal(5, Forms.FrmProd.ProdBindingSource.Count)
+                   Type(Forms.FrmProd.TextBox1, "520")
+                   Assert.Equal(2, Forms.FrmProd.ProdBindingSource.Count)
+                   Forms.FrmParams.ComboBox4.Text = "μόνο στο 2ο"
+                   Type(Forms.FrmProd.TextBox1, "6")
+                   Assert.Equal(2, Forms.FrmProd.ProdBindingSource.Count)
+                   Type(Forms.FrmProd.TextBox1, "61")
+                   Assert.Equal(2, Forms.FrmProd.ProdBindingSource.Count)
+                   Type(Forms.FrmProd.TextBox1, "610")
+                   Assert.Equal(2, Forms.FrmProd.ProdBindingSource.Count)
+                   Type(Forms.FrmProd.TextBox1, "70")
+                   Assert.Equal(1, Forms.FrmProd.ProdBindingSource.Count)
+                   Assert.True(Forms.FrmProdΕπιλεγμένο.Visible)
+               End Sub)
+    End Sub
+End Class

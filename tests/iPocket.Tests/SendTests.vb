@@ -20,6 +20,7 @@ Public Class SendTests
         Assert.StartsWith("Header APL;201;", lines(2))
         ' The second document's totals are its own line's, not those of the first document's last line.
         Assert.EndsWith(";1.2;0.16;1.36;0", lines(2))
+        Assert.Equal(801.36, Row("SELECT round(Ypoloipo, 2) FROM Cust WHERE Code = 'C002'")(0))
         Assert.Equal(18, lines(3).Split(";"c).Length)
         Assert.All(lines.Skip(4).Take(3), Sub(l) Assert.StartsWith("Detail ", l))
         Assert.Equal({"5201", "6101", "5202"}, lines.Skip(4).Take(3).Select(Function(l) l.Split(";"c)(2)))
