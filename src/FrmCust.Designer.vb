@@ -185,6 +185,7 @@ Partial Class FrmCust
         'Button1
         '
         Me.Button1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Button1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
         Me.Button1.Location = New System.Drawing.Point(202, 20)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(36, 20)
@@ -226,7 +227,9 @@ Partial Class FrmCust
         Me.ΥπόλοιποTextBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.ΥπόλοιποTextBox.BackColor = System.Drawing.SystemColors.Info
         Me.ΥπόλοιποTextBox.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ΥπόλοιποTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CustBindingSource, "Ypoloipo", True))
+        ' The balance writes to the customer's row as it changes, as FrmDetails' line fields do, so the
+        ' balance that a printed document sets stays in the row under Mono.
+        Me.ΥπόλοιποTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CustBindingSource, "Ypoloipo", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged) With {.FormattingEnabled = True})
         Me.ΥπόλοιποTextBox.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
         Me.ΥπόλοιποTextBox.Location = New System.Drawing.Point(172, 222)
         Me.ΥπόλοιποTextBox.Name = "ΥπόλοιποTextBox"

@@ -32,6 +32,7 @@ Public Class FrmCust
     End Sub
     Private Sub FrmCust_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         WindowState = FormWindowState.Maximized
+        ΠλέγμαΧωρίςΠληκτρολόγηση(CustDataGrid, TextBox1)
         ' This keeps the designer from filling the tables. ClearBeforeFill means each fill
         ' replaces the rows.
         If iPocket.iPocketDataSetUtil.DesignerUtil.IsRunTime Then

@@ -156,6 +156,7 @@ Partial Class FrmCustView
         '
         'Button1
         '
+        Me.Button1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
         Me.Button1.Location = New System.Drawing.Point(188, 27)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(27, 20)

@@ -19,6 +19,7 @@ Partial Public Class FrmCustView
     End Sub
 
     Private Sub FrmCustView_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ΠλέγμαΧωρίςΠληκτρολόγηση(CustDataGrid, TextBox1)
         If iPocketDataSetUtil.DesignerUtil.IsRunTime Then
             Me.CustTableAdapter.Fill(Me.IPocketDataSet.Cust)
         End If

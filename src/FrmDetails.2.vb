@@ -85,7 +85,15 @@ Partial Public Class FrmDetails
     End Function
 
     Private Sub FrmDetails_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        ΔείξεΤοΠαραστατικό()
+    End Sub
 
+    ''' <summary>
+    ''' Shows the document of the header id in IdTextBox1: its lines, and its customer over the
+    ''' totals. A saved line calls it before the totals are counted, since under Mono this form is
+    ''' not always activated again when the line screens close.
+    ''' </summary>
+    Sub ΔείξεΤοΠαραστατικό()
         ' With header id 0 the filter is left as it was, not cleared.
         If HeaderIDTextBoxGet() <> 0 Then
             ΔείξεΤιςΓραμμέςΤουΠαραστατικού(HeaderIDTextBoxGet())
@@ -124,6 +132,7 @@ Partial Public Class FrmDetails
     End Sub
 
     Private Sub FrmDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ΠλέγμαΧωρίςΠληκτρολόγηση(DetailsDataGrid)
         If DesignerUtil.IsRunTime Then
             Me.ParamsTableAdapter.Fill(Me.IPocketDataSet.params)
         End If

@@ -306,6 +306,7 @@ Partial Class FrmDetails
         'Button1
         '
         Me.Button1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Button1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
         Me.Button1.Location = New System.Drawing.Point(0, 131)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(72, 20)
@@ -896,6 +897,7 @@ Partial Class FrmDetails
         '
         'ΕλαβαButton
         '
+        Me.ΕλαβαButton.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
         Me.ΕλαβαButton.Location = New System.Drawing.Point(168, 74)
         Me.ΕλαβαButton.Name = "ΕλαβαButton"
         Me.ΕλαβαButton.Size = New System.Drawing.Size(64, 20)

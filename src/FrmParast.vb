@@ -12,6 +12,7 @@ Public Class FrmParast
 
     Private Sub FrmParast_Load(ByVal sender As System.Object, _
                             ByVal e As System.EventArgs) Handles MyBase.Load
+        ΠλέγμαΧωρίςΠληκτρολόγηση(ParastDataGrid)
         If (iPocketDataSetUtil.DesignerUtil.IsRunTime) Then
             ' Put your customization code here...
         End If

@@ -151,6 +151,7 @@ Partial Class FrmProd
         '
         'Button1
         '
+        Me.Button1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
         Me.Button1.Location = New System.Drawing.Point(209, 53)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(28, 21)

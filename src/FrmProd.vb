@@ -100,6 +100,7 @@ Partial Public Class FrmProd
     End Sub
 
     Private Sub FrmProd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ΠλέγμαΧωρίςΠληκτρολόγηση(ProdDataGrid, TextBox1)
         ' Loads products with customer code "0", the same code the fallback filters use.
         Me.ProdTableAdapter.FillByΚωδΠελάτη(Me.IPocketDataSet.Prod, "0")
     End Sub

@@ -172,6 +172,7 @@ Partial Class FrmProdView
         '
         'Button1
         '
+        Me.Button1.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Regular)
         Me.Button1.Location = New System.Drawing.Point(211, 28)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(28, 18)

@@ -14,6 +14,7 @@ Public Class FrmProdView
 
     Private Sub FrmProdView_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        ΠλέγμαΧωρίςΠληκτρολόγηση(ProdDataGrid, TextBox1)
         If iPocketDataSetUtil.DesignerUtil.IsRunTime Then
 
             ProdTableAdapter.FillByΚωδΠελάτηOXI_0(IPocketDataSet.Prod, "0")

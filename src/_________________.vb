@@ -144,6 +144,7 @@ Public Class FrmProdΕπιλεγμένο
 
             .DetailsBindingSource.MoveFirst()
             .DetailsBindingSource.MoveLast()
+            .ΔείξεΤοΠαραστατικό()
             .ΕνημέρωσηΣυνόλων()
 
             .TabControl1.SelectedIndex = 0

@@ -9,6 +9,7 @@ Public Class frmCustAddrs
     End Sub
 
     Private Sub frmCustAddrs_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ΠλέγμαΧωρίςΠληκτρολόγηση(CustAddrsDataGrid)
         If iPocketDataSetUtil.DesignerUtil.IsRunTime Then
 
         End If

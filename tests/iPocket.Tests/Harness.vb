@@ -88,6 +88,12 @@ Public Module Harness
         Pump()
     End Sub
 
+    ''' <summary>Keys typed on the keyboard: they reach the focused control of the active window.</summary>
+    Public Sub Press(ByVal keys As String)
+        SendKeys.SendWait(keys)
+        Pump()
+    End Sub
+
     ''' <summary>Runs a query on iPocket.sdf and gives its first row's values.</summary>
     Public Function Row(ByVal sql As String) As Object()
         Using connection As New SqliteConnection("Data Source=" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "iPocket.sdf") & ";Version=3")

@@ -150,3 +150,56 @@ Public Class PlafondAndSearchTests
                End Sub)
     End Sub
 End Class
+
+Public Class NextDocumentTests
+    ''' <summary>The next document is started from the customer list that stays open after printing.</summary>
+    Private Shared Sub StartFromTheList(ByVal customerSearch As String)
+        Type(Forms.FrmCust.TextBox1, customerSearch)
+        Tap(Forms.FrmCust.PictureBox1)
+        If Forms.frmCustAddrs.CustAddrsBindingSource.Count > 0 Then Tap(Forms.frmCustAddrs.PictureBox1)
+        Forms.FrmParast.ParastBindingSource.Position = 0
+        Tap(Forms.FrmParast.PictureBox1)
+    End Sub
+
+    <Fact>
+    Public Sub NextDocumentShowsTotalsSavesAndPrintsOnlyItsOwnLines()
+        RunDay(Sub()
+                   Forms.Form1.Show()
+                   Pump()
+                   ChooseParameters("ASCII αρχείο 1253", "COM3", "από το 1ο")
+                   IssueDocument("C002", "TDA", "5202", "4")
+                   StartFromTheList("C003")
+                   AddLine("6102", "1")
+                   With Forms.FrmDetails
+                       Assert.Equal({"6102"}, Enumerable.Range(0, .DetailsBindingSource.Count).Select(Function(i) CStr(.DetailsDataGrid.Item(i, 0))))
+                       Assert.Equal("0.65", .TextBoxΚαθΑξία.Text)
+                       Assert.Equal("0.80", .TextBoxΤελΑξία.Text)
+                       Assert.StartsWith("Μίνι Μάρκετ Δημητρίου", .Label9.Text)
+                   End With
+                   SaveDocument()
+                   PrintDocument()
+               End Sub)
+        Assert.Equal({"C003", 0.65, 0.8, 0.15}, Row("SELECT CustCode, round(Total, 2), round(TotalEnd, 2), round(TotalVat, 2) FROM Headers WHERE ParNo = 102"))
+        Dim invoice As String = File.ReadAllText("/iPocket/Invoice.txt")
+        Assert.Contains("6102   Αναψυκτικό κόλα 330ml", invoice)
+        Assert.DoesNotContain("5202", invoice)
+        Assert.Contains("Τελική αξία:       0.80", invoice)
+    End Sub
+
+    <Fact>
+    Public Sub CustomersBalanceFollowsEachPrintedDocument()
+        RunDay(Sub()
+                   Forms.Form1.Show()
+                   Pump()
+                   ChooseParameters("Καμμία", "COM1", "από το 1ο")
+                   IssueDocument("C002", "TDA", "5202", "4")
+                   Type(Forms.FrmCust.TextBox1, "C002")
+                   Assert.Equal(805.42, Forms.FrmCust.Υπόλοιπο)
+                   StartFromTheList("C002")
+                   AddLine("5202", "1")
+                   SaveDocument()
+                   PrintDocument()
+               End Sub)
+        Assert.Equal(806.78, Math.Round(CDbl(Row("SELECT Ypoloipo FROM Cust WHERE Code = 'C002'")(0)), 2))
+    End Sub
+End Class

@@ -1,0 +1,21 @@
+''' <summary>
+''' The handheld's grids take no typing. Under Mono a DataGrid opens an editor on its current cell,
+''' which takes the focus and the keys, writes them into the row, and its Enter only moves the row.
+''' </summary>
+Module Grids
+    ''' <summary>
+    ''' Switches the grid's cell editors off, lets Enter reach the grid's and the form's key handlers,
+    ''' and sends a character typed on the grid to the search box, when the screen has one.
+    ''' </summary>
+    Public Sub ΠλέγμαΧωρίςΠληκτρολόγηση(ByVal Πλέγμα As DataGrid, Optional ByVal Αναζήτηση As TextBox = Nothing)
+        For Each Στήλη As DataGridTextBoxColumn In Πλέγμα.TableStyles(0).GridColumnStyles
+            Στήλη.TextBox.Enabled = False
+        Next
+        AddHandler Πλέγμα.PreviewKeyDown, Sub(sender As Object, e As PreviewKeyDownEventArgs) e.IsInputKey = (e.KeyCode = Keys.Enter)
+        If Αναζήτηση IsNot Nothing Then
+            AddHandler Πλέγμα.KeyPress, Sub(sender As Object, e As KeyPressEventArgs)
+                                            If Not Char.IsControl(e.KeyChar) Then Αναζήτηση.SelectedText = e.KeyChar
+                                        End Sub
+        End If
+    End Sub
+End Module
