@@ -4,12 +4,13 @@
 ''' </summary>
 Module Grids
     ''' <summary>
-    ''' Switches the grid's cell editors off, lets Enter reach the grid's and the form's key handlers,
-    ''' and sends a character typed on the grid to the search box, when the screen has one.
+    ''' Keeps the grid's cell editors hidden, so that they take neither the focus nor the keys, lets
+    ''' Enter reach the grid's and the form's key handlers, and sends a character typed on the grid
+    ''' to the search box, when the screen has one.
     ''' </summary>
     Public Sub ΠλέγμαΧωρίςΠληκτρολόγηση(ByVal Πλέγμα As DataGrid, Optional ByVal Αναζήτηση As TextBox = Nothing)
         For Each Στήλη As DataGridTextBoxColumn In Πλέγμα.TableStyles(0).GridColumnStyles
-            Στήλη.TextBox.Enabled = False
+            AddHandler Στήλη.TextBox.VisibleChanged, Sub(sender As Object, e As EventArgs) CType(sender, TextBox).Visible = False
         Next
         AddHandler Πλέγμα.PreviewKeyDown, Sub(sender As Object, e As PreviewKeyDownEventArgs) e.IsInputKey = (e.KeyCode = Keys.Enter)
         If Αναζήτηση IsNot Nothing Then
