@@ -90,8 +90,8 @@ Partial Public Class FrmDetails
 
     ''' <summary>
     ''' Shows the document of the header id in IdTextBox1: its lines, and its customer over the
-    ''' totals. A saved line calls it before the totals are counted, since under Mono this form is
-    ''' not always activated again when the line screens close.
+    ''' totals. A new document calls it as it starts, and a saved line before the totals are counted,
+    ''' since under Mono this form is not always activated again when the line screens close.
     ''' </summary>
     Sub ΔείξεΤοΠαραστατικό()
         ' With header id 0 the filter is left as it was, not cleared.

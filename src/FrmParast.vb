@@ -104,6 +104,7 @@ Public Class FrmParast
             .ΚατάστασηΕπικεφαλίδας.Text = "Νέο παραστατικό"
             .HeadersBindingSource.AddNew()
             .HeadersBindingSource.MoveLast()
+            .ΔείξεΤοΠαραστατικό()
             .ΚλήσηΛίσταςΕιδώνΓιαΕπιλογήΣεΠαραστατικό()
             .TextBoxΤρΠληρωμής.Text = FrmCust.ΚωδικόςΤρόπουΠληρωμής
             .TabPage1.Show()

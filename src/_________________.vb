@@ -142,6 +142,8 @@ Public Class FrmProdΕπιλεγμένο
             .DetailsTableAdapter.InsertQuery(.IdTextBox1.Text, TextBoxΚωδικόςΕίδους.Text, CDec(ΠοσότηταTextBox4.Text), CDec(ΤιμήTextBox5.Text), _
                 CDec(ΕκπτωσηTextBox6.Text), CDec(ΑξίαTextBox8.Text), ΠεριγραφήΕίδουςTextBox2.Text, 0, ΣυνολικήΑξίαGet, ΦΠΑΑξίαGet, CDec(ΦΠΑTextBox.Text))
 
+            ' The line is ended here, since the filter that follows may not change and end it.
+            .DetailsBindingSource.EndEdit()
             .DetailsBindingSource.MoveFirst()
             .DetailsBindingSource.MoveLast()
             .ΔείξεΤοΠαραστατικό()

@@ -12,6 +12,7 @@ Imports Mono.Data.Sqlite
 Public Module Harness
     Public ReadOnly Answers As New Queue(Of String)
     Public ReadOnly Messages As New List(Of String)
+    Private ReadOnly Seen As New Dictionary(Of Form, Date)
 
     Public Sub Answer(ParamArray answersInOrder() As String)
         For Each a As String In answersInOrder
@@ -108,7 +109,10 @@ Public Module Harness
     End Function
 
     Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
+        ' A box is answered after a user's moment to read it, when the window manager has activated it.
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not Seen.ContainsKey(f) Then Seen(f) = Now
+            If Now - Seen(f) < TimeSpan.FromMilliseconds(500) Then Continue For
             Dim text As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             Dim buttons As List(Of Button) = f.Controls.OfType(Of Button).ToList()
             If text IsNot Nothing Then

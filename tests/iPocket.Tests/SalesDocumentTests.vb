@@ -187,6 +187,24 @@ Public Class NextDocumentTests
     End Sub
 
     <Fact>
+    Public Sub NextDocumentLeftWithoutLinesClosesWithoutSaving()
+        RunDay(Sub()
+                   Forms.Form1.Show()
+                   Pump()
+                   ChooseParameters("ASCII αρχείο 1253", "COM3", "από το 1ο")
+                   IssueDocument("C002", "TDA", "5202", "4")
+                   StartFromTheList("C003")
+                   Tap(Forms.FrmProd.PictureBox3)
+                   Assert.Equal(0, Forms.FrmDetails.DetailsBindingSource.Count)
+                   Tap(Forms.FrmDetails.PictureBox2)
+                   Assert.False(Forms.FrmDetails.Visible)
+               End Sub)
+        Assert.Equal({"Να αποθηκευτεί;", "Να εκτυπωθεί;"}, Messages)
+        Assert.Equal("101", Row("SELECT Number FROM Parast WHERE Code = 'TDA'")(0))
+        Assert.Equal(1L, Row("SELECT count(*) FROM Headers")(0))
+    End Sub
+
+    <Fact>
     Public Sub CustomersBalanceFollowsEachPrintedDocument()
         RunDay(Sub()
                    Forms.Form1.Show()
