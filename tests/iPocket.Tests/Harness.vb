@@ -43,6 +43,7 @@ Public Module Harness
     Public Sub RunProgram(ByVal test As Action)
         Answers.Clear()
         Messages.Clear()
+        Seen.Clear()
         Dim failure As Exception = Nothing
         ' An exception that a window event lets through fails the test.
         Dim unhandled As Threading.ThreadExceptionEventHandler = Sub(sender, e) failure = If(failure, e.Exception)
