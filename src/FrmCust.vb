@@ -245,7 +245,7 @@ Public Class FrmCust
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         Try
-            CustBindingSource.Filter = "Name like '%" & TextBox1.Text.Replace("'", "''") & "%' or TaxNo like '%" & TextBox1.Text.Replace("'", "''") & "%' or Code like '%" & TextBox1.Text.Replace("'", "''") & "%'"
+            ΒάλεΦίλτρο(CustBindingSource, "Name like '%" & TextBox1.Text.Replace("'", "''") & "%' or TaxNo like '%" & TextBox1.Text.Replace("'", "''") & "%' or Code like '%" & TextBox1.Text.Replace("'", "''") & "%'")
             ΓράψεΣτοLabel2ΤαΣτοιχείαΠελάτη()
         Catch ex As Exception
             MsgBox(ex.ToString)

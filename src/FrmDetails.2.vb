@@ -104,15 +104,10 @@ Partial Public Class FrmDetails
     End Sub
 
     ''' <summary>
-    ''' Shows the lines of one document. Under Mono a filter that leaves the current position past
-    ''' the end of the list makes the bound fields stop following the rows, so they are held while
-    ''' it changes and then refreshed from the row that is current after it.
+    ''' Shows the lines of one document.
     ''' </summary>
     Sub ΔείξεΤιςΓραμμέςΤουΠαραστατικού(ByVal idHeader As Integer)
-        DetailsBindingSource.SuspendBinding()
-        DetailsBindingSource.Filter = "HeaderId = " & idHeader
-        DetailsBindingSource.ResumeBinding()
-        DetailsBindingSource.ResetBindings(False)
+        ΒάλεΦίλτρο(DetailsBindingSource, "HeaderId = " & idHeader)
     End Sub
 
     Private Sub FrmDetails_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus

@@ -13,6 +13,7 @@ Public Class FrmΛίσταΠαραστατικών
     End Sub
 
     Private Sub FrmΛίσταΠαραστατικών_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ΠλέγμαΧωρίςΠληκτρολόγηση(ΛίσταΠαραστατικώνDataGrid)
         If DesignerUtil.IsRunTime Then
             Me.ΛίσταΠαραστατικώνTableAdapter.Fill(Me.IPocketDataSet.ΛίσταΠαραστατικών)
         End If
@@ -30,7 +31,7 @@ Public Class FrmΛίσταΠαραστατικών
         Dim CustCode As String = Me.ΛίσταΠαραστατικώνDataGrid.Item(MyCurrentRow, 4)
 
         FrmCust.Show()
-        FrmCust.CustBindingSource.Filter = "Code='" & CustCode.ToString & "'"
+        ΒάλεΦίλτρο(FrmCust.CustBindingSource, "Code='" & CustCode.ToString & "'")
 
         Dim idAddr As Integer
         Try

@@ -19,4 +19,16 @@ Module Grids
                                         End Sub
         End If
     End Sub
+
+    ''' <summary>
+    ''' Sets a list's filter. Under Mono a filter that leaves the current position past the end of
+    ''' the list makes the grid and the bound fields stop following the rows, so they are held while
+    ''' it changes and then refreshed from the row that is current after it.
+    ''' </summary>
+    Sub ΒάλεΦίλτρο(ByVal Λίστα As BindingSource, ByVal Φίλτρο As String)
+        Λίστα.SuspendBinding()
+        Λίστα.Filter = Φίλτρο
+        Λίστα.ResumeBinding()
+        Λίστα.ResetBindings(False)
+    End Sub
 End Module

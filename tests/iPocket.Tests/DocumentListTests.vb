@@ -42,4 +42,33 @@ Public Class DocumentListTests
                End Sub)
         Assert.Equal({"102", "1"}, {Row("SELECT Number FROM Parast WHERE Code = 'TDA'")(0), Row("SELECT Number FROM Parast WHERE Code = 'AKY'")(0)})
     End Sub
+
+    <Fact>
+    Public Sub DocumentOfATappedCustomerIsReprintedAndCancelledWithThatCustomer()
+        RunDay(Sub()
+                   Forms.Form1.Show()
+                   Pump()
+                   ChooseParameters("ASCII αρχείο 1253", "COM1", "από το 1ο")
+                   Tap(Forms.Form1.PictureBox1)
+                   TapCell(Forms.FrmCust.CustDataGrid, 1, 1)
+                   Tap(Forms.FrmCust.PictureBox1)
+                   Tap(Forms.FrmParast.PictureBox1)
+                   AddLine("5202", "4")
+                   SaveDocument()
+                   PrintDocument()
+                   For Each action As PictureBox In {Forms.FrmΛίσταΠαραστατικών.PictureBox3, Forms.FrmΛίσταΠαραστατικών.PictureBox1}
+                       Forms.Form1.MenuItem4.PerformClick()
+                       Pump()
+                       TapCell(Forms.FrmΛίσταΠαραστατικών.ΛίσταΠαραστατικώνDataGrid, 0, 0)
+                       Answer("Yes", "Yes")
+                       Tap(action)
+                       Dim invoice As String = File.ReadAllText("/iPocket/Invoice.txt")
+                       Assert.Contains("Πελάτης: C002   Κωνσταντίνου & ΣΙΑ Ο.Ε.", invoice)
+                       Assert.Contains("ΑΦΜ: 098765432", invoice)
+                       Assert.Contains("Πρ. υπόλοιπο:      805.42", invoice)
+                       Assert.Contains(If(action Is Forms.FrmΛίσταΠαραστατικών.PictureBox3, "TDA  Αρ. 101 ", "AKY  Αρ. 1 "), invoice)
+                       Assert.Contains(If(action Is Forms.FrmΛίσταΠαραστατικών.PictureBox3, "ΤΕΜ  4.00", "ΤΕΜ  -4.00"), invoice)
+                   Next
+               End Sub)
+    End Sub
 End Class

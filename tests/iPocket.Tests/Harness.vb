@@ -84,6 +84,21 @@ Public Module Harness
         Pump()
     End Sub
 
+    ''' <summary>
+    ''' A user's tap on a grid's cell: the mouse's press and release go to the window under it, which
+    ''' is the cell's editor where one shows over the cell.
+    ''' </summary>
+    Public Sub TapCell(ByVal grid As DataGrid, ByVal rowNumber As Integer, ByVal columnNumber As Integer)
+        Dim cell As Rectangle = grid.GetCellBounds(rowNumber, columnNumber)
+        Dim point As New Point(cell.X + cell.Width \ 2, cell.Y + cell.Height \ 2)
+        Dim target As Control = If(grid.GetChildAtPoint(point, GetChildAtPointSkip.Invisible), grid)
+        point = target.PointToClient(grid.PointToScreen(point))
+        For Each button As Integer In {&H201, &H202}
+            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {Message.Create(target.Handle, button, IntPtr.Zero, New IntPtr(point.Y << 16 Or point.X))})
+        Next
+        Pump()
+    End Sub
+
     ''' <summary>Typing into a text box.</summary>
     Public Sub Type(ByVal box As Control, ByVal text As String)
         box.Text = text

@@ -127,6 +127,28 @@ Public Class PlafondAndSearchTests
     End Sub
 
     <Fact>
+    Public Sub CustomerFoundAfterATappedRowGoesOnWithItsAddressAndBalance()
+        RunDay(Sub()
+                   Forms.Form1.Show()
+                   Pump()
+                   ChooseParameters("ASCII αρχείο 1253", "COM1", "από το 1ο")
+                   Tap(Forms.Form1.PictureBox1)
+                   TapCell(Forms.FrmCust.CustDataGrid, 3, 1)
+                   Press("111")
+                   Assert.Equal({"2310555666", "450"}, {Forms.FrmCust.TelTextBox.Text, Forms.FrmCust.ΥπόλοιποTextBox.Text})
+                   Tap(Forms.FrmCust.PictureBox1)
+                   Assert.Equal(1, Forms.frmCustAddrs.ΠλήθοςΔιευθύνσεων)
+                   Tap(Forms.frmCustAddrs.PictureBox1)
+                   Tap(Forms.FrmParast.PictureBox1)
+                   AddLine("5202", "4")
+                   SaveDocument()
+                   PrintDocument()
+               End Sub)
+        Assert.Equal({"C003", 3L}, Row("SELECT CustCode, idAddrr FROM Headers WHERE ParNo = 101"))
+        Assert.Contains("Πρ. υπόλοιπο:      450.00", File.ReadAllText("/iPocket/Invoice.txt"))
+    End Sub
+
+    <Fact>
     Public Sub ProductSearchWaitsForTheChosenDigit()
         RunDay(Sub()
                    Forms.Form1.Show()
