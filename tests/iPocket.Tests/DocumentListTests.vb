@@ -6,8 +6,7 @@ Public Class DocumentListTests
         Forms.Form1.MenuItem4.PerformClick()
         Pump()
         With Forms.FrmΛίσταΠαραστατικών
-            .ΛίσταΠαραστατικώνBindingSource.Position = .ΛίσταΠαραστατικώνBindingSource.Find("ParNo", parNo)
-            Tap(.ΛίσταΠαραστατικώνDataGrid)
+            TapCell(.ΛίσταΠαραστατικώνDataGrid, .ΛίσταΠαραστατικώνBindingSource.Find("ParNo", parNo), 0)
         End With
     End Sub
 
@@ -56,18 +55,18 @@ Public Class DocumentListTests
                    AddLine("5202", "4")
                    SaveDocument()
                    PrintDocument()
-                   For Each action As PictureBox In {Forms.FrmΛίσταΠαραστατικών.PictureBox3, Forms.FrmΛίσταΠαραστατικών.PictureBox1}
-                       Forms.Form1.MenuItem4.PerformClick()
-                       Pump()
-                       TapCell(Forms.FrmΛίσταΠαραστατικών.ΛίσταΠαραστατικώνDataGrid, 0, 0)
+                   ' The reprint, then the cancellation.
+                   For Each printed In {(Action:=Forms.FrmΛίσταΠαραστατικών.PictureBox3, Number:="TDA  Αρ. 101 ", Line:="ΤΕΜ  4.00"),
+                                        (Action:=Forms.FrmΛίσταΠαραστατικών.PictureBox1, Number:="AKY  Αρ. 1 ", Line:="ΤΕΜ  -4.00")}
+                       OpenListAt(101)
                        Answer("Yes", "Yes")
-                       Tap(action)
+                       Tap(printed.Action)
                        Dim invoice As String = File.ReadAllText("/iPocket/Invoice.txt")
                        Assert.Contains("Πελάτης: C002   Κωνσταντίνου & ΣΙΑ Ο.Ε.", invoice)
                        Assert.Contains("ΑΦΜ: 098765432", invoice)
                        Assert.Contains("Πρ. υπόλοιπο:      805.42", invoice)
-                       Assert.Contains(If(action Is Forms.FrmΛίσταΠαραστατικών.PictureBox3, "TDA  Αρ. 101 ", "AKY  Αρ. 1 "), invoice)
-                       Assert.Contains(If(action Is Forms.FrmΛίσταΠαραστατικών.PictureBox3, "ΤΕΜ  4.00", "ΤΕΜ  -4.00"), invoice)
+                       Assert.Contains(printed.Number, invoice)
+                       Assert.Contains(printed.Line, invoice)
                    Next
                End Sub)
     End Sub
