@@ -54,7 +54,7 @@ Public Class FrmCust
         Try
             ' Single quotes are doubled so a name containing an apostrophe cannot break the filter
             ' expression. This search does not match on Code, unlike the typing filter below.
-            CustBindingSource.Filter = "Name like '%" & TextBox1.Text.Replace("'", "''") & "%' or TaxNo like '%" & TextBox1.Text.Replace("'", "''") & "%'"
+            ΒάλεΦίλτρο(CustBindingSource, "Name like '%" & TextBox1.Text.Replace("'", "''") & "%' or TaxNo like '%" & TextBox1.Text.Replace("'", "''") & "%'")
             CustDataGrid.Focus()
         Catch ex As Exception
             MsgBox(ex.ToString)

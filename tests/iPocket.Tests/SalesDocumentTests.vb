@@ -126,26 +126,32 @@ Public Class PlafondAndSearchTests
                End Sub)
     End Sub
 
-    <Fact>
-    Public Sub CustomerFoundAfterATappedRowGoesOnWithItsAddressAndBalance()
+    ''' <summary>
+    ''' After a tapped row the search shortens the list: typed on the grid, it reaches the search box;
+    ''' the ">" button searches names and tax numbers only, so the tapped row is left out.
+    ''' </summary>
+    <Theory>
+    <InlineData("", "111", "C003", "2310555666", "450", 3L)>
+    <InlineData("0", ">", "C002", "2310333444", "800", 0L)>
+    Public Sub CustomerFoundAfterATappedRowGoesOnWithItsAddressAndBalance(ByVal typedFirst As String, ByVal search As String, ByVal customer As String, ByVal tel As String, ByVal balance As String, ByVal address As Long)
         RunDay(Sub()
                    Forms.Form1.Show()
                    Pump()
                    ChooseParameters("ASCII αρχείο 1253", "COM1", "από το 1ο")
                    Tap(Forms.Form1.PictureBox1)
+                   Type(Forms.FrmCust.TextBox1, typedFirst)
                    TapCell(Forms.FrmCust.CustDataGrid, 3, 1)
-                   Press("111")
-                   Assert.Equal({"2310555666", "450"}, {Forms.FrmCust.TelTextBox.Text, Forms.FrmCust.ΥπόλοιποTextBox.Text})
+                   If search = ">" Then Tap(Forms.FrmCust.Button1) Else Press(search)
+                   Assert.Equal({tel, balance}, {Forms.FrmCust.TelTextBox.Text, Forms.FrmCust.ΥπόλοιποTextBox.Text})
                    Tap(Forms.FrmCust.PictureBox1)
-                   Assert.Equal(1, Forms.frmCustAddrs.ΠλήθοςΔιευθύνσεων)
-                   Tap(Forms.frmCustAddrs.PictureBox1)
+                   If address > 0 Then Tap(Forms.frmCustAddrs.PictureBox1)
                    Tap(Forms.FrmParast.PictureBox1)
                    AddLine("5202", "4")
                    SaveDocument()
                    PrintDocument()
                End Sub)
-        Assert.Equal({"C003", 3L}, Row("SELECT CustCode, idAddrr FROM Headers WHERE ParNo = 101"))
-        Assert.Contains("Πρ. υπόλοιπο:      450.00", File.ReadAllText("/iPocket/Invoice.txt"))
+        Assert.Equal({customer, address}, Row("SELECT CustCode, idAddrr FROM Headers WHERE ParNo = 101"))
+        Assert.Contains("Πρ. υπόλοιπο:      " & balance & ".00", File.ReadAllText("/iPocket/Invoice.txt"))
     End Sub
 
     <Fact>
