@@ -159,14 +159,14 @@ Public Class Form1
 
     End Sub
     Public Sub ΕκτύπωσηΠαραστατικού()
-        ' Any failure in reading, converting or printing ends the reprint with no message to the
-        ' user.
+        ' Any failure in reading, converting or printing ends the reprint with a message to the
+        ' user, and the port is closed.
+        Dim Printer As AsciiCE = Nothing
         Try
             Dim cErr As String = FrmParams.ΠροεπιλεγμένοςΕκτυπωτής
             Dim Β As String = ""
             ' The "Καμμία" printer setting skips reprinting entirely. Nothing is read or written.
             If cErr = "Καμμία" Then Exit Sub
-            Dim Printer As AsciiCE
             Printer = New AsciiCE("PRINTERCE_LICENSE_KEY")
             Select Case FrmParams.ΠροεπιλεγμένηComm
                 Case "COM1"
@@ -248,8 +248,13 @@ Public Class Form1
                     Z.WriteLine(Β)
                     Z.Flush()
                     Z.Close()
+                    ' The port took the opening code above, so it is closed here too.
+                    Printer.ClosePort()
+                    Printer.ShutDown()
             End Select
         Catch ex As Exception
+            MsgBox("Πρόβλημα στην εκτύπωση του Invoice.txt")
+            If Printer IsNot Nothing Then Printer.ShutDown()
         End Try
 
     End Sub

@@ -52,9 +52,10 @@ Public Class FrmCust
     End Sub
     Private Sub ΕύρεσηΠελάτη()
         Try
-            ' Single quotes are doubled so a name containing an apostrophe cannot break the filter
-            ' expression. This search does not match on Code, unlike the typing filter below.
-            ΒάλεΦίλτρο(CustBindingSource, "Name like '%" & TextBox1.Text.Replace("'", "''") & "%' or TaxNo like '%" & TextBox1.Text.Replace("'", "''") & "%'")
+            ' Quotes are doubled and wildcards bracketed, so typed text such as O'M or 5*0 cannot
+            ' break the filter expression. This search does not match on Code, unlike the typing
+            ' filter below.
+            ΒάλεΦίλτρο(CustBindingSource, "Name like '%" & ΚείμενοΓιαLike(TextBox1.Text) & "%' or TaxNo like '%" & ΚείμενοΓιαLike(TextBox1.Text) & "%'")
             CustDataGrid.Focus()
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -183,6 +184,8 @@ Public Class FrmCust
         End Try
     End Function
     Private Sub Επόμενο()
+        ' With no customer in the list there is nothing to go on with.
+        If ΚωδικόςΠελάτη() = "" Then Exit Sub
         Cursor.Current = Cursors.WaitCursor
         frmCustAddrs.Show()
         ' The customer's address count decides the route. With no addresses, the sales document
@@ -245,7 +248,7 @@ Public Class FrmCust
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         Try
-            ΒάλεΦίλτρο(CustBindingSource, "Name like '%" & TextBox1.Text.Replace("'", "''") & "%' or TaxNo like '%" & TextBox1.Text.Replace("'", "''") & "%' or Code like '%" & TextBox1.Text.Replace("'", "''") & "%'")
+            ΒάλεΦίλτρο(CustBindingSource, "Name like '%" & ΚείμενοΓιαLike(TextBox1.Text) & "%' or TaxNo like '%" & ΚείμενοΓιαLike(TextBox1.Text) & "%' or Code like '%" & ΚείμενοΓιαLike(TextBox1.Text) & "%'")
             ΓράψεΣτοLabel2ΤαΣτοιχείαΠελάτη()
         Catch ex As Exception
             MsgBox(ex.ToString)

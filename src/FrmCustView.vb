@@ -34,7 +34,7 @@ Partial Public Class FrmCustView
     Private Sub ΕύρεσηΠελάτη()
         Try
             '--- using Dataset and binding source
-            Dim search As String = TextBox1.Text.Replace("'", "''")
+            Dim search As String = ΚείμενοΓιαLike(TextBox1.Text)
             ' Doubled quotes keep the filter expression valid; empty text gives '%%', which shows
             ' every row.
             CustBindingSource.Filter = "Name like '%" & search & "%' or TaxNo like '%" & search & "%'"

@@ -42,7 +42,8 @@ Partial Public Class FrmDetails
 
     ''' <summary>
     ''' Each getter below reads a fixed column index, so the grid's column order must match these
-    ''' indices.
+    ''' indices: 0 ProdCode, 1 Descr, 2 Quantity, 3 Price, 4 Discount, 5 Total, 6 TotalVAT, 7
+    ''' TotalEND, 8 id, 9 HeaderID, 10 Pay, 11 VATpososto.
     ''' </summary>
     Public Function ΚωδικόςΕπιλεγμένηςΓραμμήςGet() As String
         ΚωδικόςΕπιλεγμένηςΓραμμήςGet = ΠάρεΤιμήΚελιούΤρέχουσαςΓραμμής(0)
@@ -67,10 +68,10 @@ Partial Public Class FrmDetails
     End Function
 
     Public Function idΕπιλεγμένηςΓραμμήςGet() As String
-        idΕπιλεγμένηςΓραμμήςGet = ΠάρεΤιμήΚελιούΤρέχουσαςΓραμμής(6)
+        idΕπιλεγμένηςΓραμμήςGet = ΠάρεΤιμήΚελιούΤρέχουσαςΓραμμής(8)
     End Function
     Public Function idHeaderΕπιλεγμένηςΓραμμήςGet() As String
-        idHeaderΕπιλεγμένηςΓραμμήςGet = ΠάρεΤιμήΚελιούΤρέχουσαςΓραμμής(7)
+        idHeaderΕπιλεγμένηςΓραμμήςGet = ΠάρεΤιμήΚελιούΤρέχουσαςΓραμμής(9)
     End Function
 
 
@@ -359,8 +360,9 @@ Partial Public Class FrmDetails
         ΕνημέρωσηΣυνόλωνTextBoxΦΠΑ(ΣύνολοΦΠΑ)
         ΕνημέρωσηΣυνόλωνΤελΑξία(ΣύνολοΤελΑξίας)
         ' A payment type of 1 takes the whole gross amount as the receipt. Any other value sets
-        ' the receipt to 0.
-        If Me.TextBoxΤρΠληρωμής.Text = 1 Then
+        ' the receipt to 0, an empty or non-numeric one too (Val gives 0 where a comparison of the
+        ' text would fail and resume inside the Then branch).
+        If Val(Me.TextBoxΤρΠληρωμής.Text) = 1 Then
             ΕνημέρωσηΣυνόλωνΕίσπραξη()
         Else
             TextBoxΕίσπραξη.Text = 0
@@ -429,7 +431,7 @@ Partial Public Class FrmDetails
             End If
         Next
         ' The receipt gets the gross text as shown, or 0 when the payment type is not 1.
-        If TextBoxΤρΠληρωμής.Text = 1 Then
+        If Val(TextBoxΤρΠληρωμής.Text) = 1 Then
             TextBoxΕίσπραξη.Text = TextBoxΤελΑξία.Text
         Else
             TextBoxΕίσπραξη.Text = 0

@@ -30,12 +30,11 @@ Partial Public Class FrmDetails
                             ' 1 Προσδιορισμός πίνακα γραμμής φόρμας
                             If Len(MyArray(MyΓραμμήΦόρμας)) <= 1 Then MyArray(MyΓραμμήΦόρμας) = Space(120) 'Γέμισμα Space κάθε γραμμής πριν συμπληρωθεί
                             'Παρατήρηση το INVOICE αλλάζει εντός της γραμμής Invoice.txt προ του checkpoint της Is_ή_οχι_ακυρωτικο
-                            MyStrExtracted = Mid(MyArray(MyΓραμμήΦόρμας), 1, MyWid) & Mid(Trim(ΠεριεχόμενοΠεδίου(MyStr, 0, Είναι_ή_οχι_Ακυρωτικό, Επανεκτύπωση) & Space(100)), 1, MyPos)
-                            ' With MyWid 10 and MyPos 5, columns 1 to 10 are kept, the field fills
-                            ' 11 to 15, and the old line resumes from its 15th character. The item
-                            ' and footer lines keep MyWid - 1 characters instead, so there the
-                            ' field starts at column MyWid.
-                            MyArray(MyΓραμμήΦόρμας) = MyStrExtracted & Mid(MyArray(MyΓραμμήΦόρμας), Len(MyStrExtracted))
+                            MyStrExtracted = Mid(MyArray(MyΓραμμήΦόρμας), 1, MyWid - 1) & Mid(Trim(ΠεριεχόμενοΠεδίου(MyStr, 0, Είναι_ή_οχι_Ακυρωτικό, Επανεκτύπωση) & Space(100)), 1, MyPos)
+                            ' With MyWid 10 and MyPos 5, columns 1 to 9 are kept, the field fills
+                            ' 10 to 14, and the old line resumes from its 15th character, as on the
+                            ' item and footer lines: the field starts at column MyWid.
+                            MyArray(MyΓραμμήΦόρμας) = MyStrExtracted & Mid(MyArray(MyΓραμμήΦόρμας), Len(MyStrExtracted) + 1)
                             ' End 1 Προσδιορισμός πίνακα γραμμής φόρμας
                         End If
                     Loop Until MyStr Is Nothing
@@ -93,7 +92,7 @@ Partial Public Class FrmDetails
                                 If Len(MyArray(MyΓραμμήΦόρμας)) <= 1 Then MyArray(MyΓραμμήΦόρμας) = Space(132) 'Γέμισμα Space κάθε γραμμής πριν συμπληρωθεί
                                 'Παρατήρηση το INVOICE αλλάζει εντός της γραμμής Invoice.txt προ του checkpoint της Is_ή_οχι_ακυρωτικό 
                                 MyStrExtracted = Mid(MyArray(MyΓραμμήΦόρμας), 1, MyWid - 1) & Mid(Trim(ΠεριεχόμενοΠεδίου(MyStr, MyCounter, Είναι_ή_οχι_Ακυρωτικό, Επανεκτύπωση) & Space(132)), 1, MyPos)
-                                MyArray(MyΓραμμήΦόρμας) = Microsoft.VisualBasic.Left(MyStrExtracted & Mid(MyArray(MyΓραμμήΦόρμας), Len(MyStrExtracted)), 132) 'Να διατηρηθεί σταθερό μήκος 132
+                                MyArray(MyΓραμμήΦόρμας) = Microsoft.VisualBasic.Left(MyStrExtracted & Mid(MyArray(MyΓραμμήΦόρμας), Len(MyStrExtracted) + 1), 132) 'Να διατηρηθεί σταθερό μήκος 132
                                 ' 2 Προσδιορισμός πίνακα γραμμής φόρμας
                             End If
                         Loop Until MyStr Is Nothing
@@ -148,7 +147,7 @@ Partial Public Class FrmDetails
                             If Len(MyArray(MyΓραμμήΦόρμας)) <= 1 Then MyArray(MyΓραμμήΦόρμας) = Space(120) 'Γέμισμα Space κάθε γραμμής πριν συμπληρωθεί
                             'Παρατήρηση το INVOICE αλλάζει εντός της γραμμής Invoice.txt προ του checkpoint της Is_ή_οχι_ακυρωτικο
                             MyStrExtracted = Mid(MyArray(MyΓραμμήΦόρμας), 1, MyWid - 1) & Mid(Trim(ΠεριεχόμενοΠεδίου(MyStr, 0, Είναι_ή_οχι_Ακυρωτικό, Επανεκτύπωση) & Space(100)), 1, MyPos)
-                            MyArray(MyΓραμμήΦόρμας) = MyStrExtracted & Mid(MyArray(MyΓραμμήΦόρμας), Len(MyStrExtracted))
+                            MyArray(MyΓραμμήΦόρμας) = MyStrExtracted & Mid(MyArray(MyΓραμμήΦόρμας), Len(MyStrExtracted) + 1)
                             ' End 1 Προσδιορισμός πίνακα γραμμής φόρμας
                         End If
                     Loop Until MyStr Is Nothing

@@ -60,12 +60,11 @@ Partial Public Class FrmDetails
             Case "Ημερομηνία"
                 FieldValue = Date.Today
             Case "Ωρα"
-                ' Hour and minute are not zero-padded, so 9:05 prints as "9:5".
-                FieldValue = Date.Now.Hour & ":" & Date.Now.Minute
+                ' The minute is zero-padded, so 9:05 prints as "9:05".
+                FieldValue = Date.Now.Hour & ":" & Format(Date.Now.Minute, "00")
             Case "Τρόπος πληρωμής"
-                ' A payment code of 1 prints cash, and any other number prints credit. Non-numeric
-                ' text throws, because there is no catch here.
-                If CDbl(TextBoxΤρΠληρωμής.Text) = 1 Then
+                ' A payment code of 1 prints cash, and any other code prints credit.
+                If Val(TextBoxΤρΠληρωμής.Text) = 1 Then
                     FieldValue = "Μετρητά"
                 Else
                     FieldValue = "Επι πιστώσει"
@@ -376,8 +375,8 @@ Partial Public Class FrmDetails
                     sLine = objReader.ReadLine()
                     If Mid(sLine, 1, 3) = FrmParast.ΚωδικόςΠαραστατικούΕπιλεγμένος Then
                         ' Footer count is the field at column 43 minus the fields at columns 16
-                        ' and 32. For example, 60 - 10 - 40 gives 10.
-                        LineSelection = CInt(Mid(sLine, 43, 10)) - CInt(Mid(sLine, 16, 10)) - CInt(Mid(sLine, 32, 10))
+                        ' and 27, the header and item counts. For example, 60 - 10 - 40 gives 10.
+                        LineSelection = CInt(Mid(sLine, 43, 10)) - CInt(Mid(sLine, 16, 10)) - CInt(Mid(sLine, 27, 10))
                         Exit Try
                     End If
                 Loop Until sLine Is Nothing

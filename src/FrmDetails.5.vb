@@ -102,8 +102,8 @@ Partial Public Class FrmDetails
 
         ' Payment code 1 is cash and 99 is credit. Setting the text fires
         ' TextBoxΤρΠληρωμής_TextChanged, which updates the description, the receipt button and the
-        ' totals.
-        If CDbl(Me.TextBoxΤρΠληρωμής.Text) = 1 Then
+        ' totals. An empty or non-numeric code counts as credit.
+        If Val(Me.TextBoxΤρΠληρωμής.Text) = 1 Then
             Me.TextBoxΤρΠληρωμής.Text = 99
         Else
             Me.TextBoxΤρΠληρωμής.Text = 1
@@ -152,7 +152,7 @@ Partial Public Class FrmDetails
         ' Να κάνει ενημέρωση στην περιγραφή του τρόπου πληρωμής και να ενεργοποιεί ή απενεργοποιεί την είσπραξη
         On Error Resume Next
         ' Any value other than 1 is shown as credit, and receipts are only offered for cash.
-        If CDbl(Me.TextBoxΤρΠληρωμής.Text) = 1 Then
+        If Val(Me.TextBoxΤρΠληρωμής.Text) = 1 Then
             Me.TextBoxΤρΠληρωμήςΠεριγραφή.Text = "Μετρητά"
             Me.ΕλαβαButton.Visible = True
         Else
@@ -176,6 +176,9 @@ Partial Public Class FrmDetails
         ' sign 1 and 7 at sign −1.
         Dim ΛειτουργίαΜείωσης As Double = FrmParast.ΠρόσημοΕίδους()
 
+        ' The product list is taken to the line's own product, which is not always the last one
+        ' chosen.
+        ΒάλεΦίλτρο(FrmProd.ProdBindingSource, "Code='" & ΚωδικόςΕπιλεγμένηςΓραμμήςGet() & "'")
         Υπόλοιπο_Παρόν = FrmProd.ΥπόλοιποΕπιλεγμένηςΓραμμήςGet
         Υπόλοιπο_Νέο = Υπόλοιπο_Παρόν - CDbl(ΠοσότηταΕπιλεγμένηςΓραμμήςGet()) * ΛειτουργίαΜείωσης * -1 ' Αυτό είναι το νέο υπόλοιπο.
 

@@ -96,6 +96,8 @@ Public Class FrmParast
 
     End Function
     Private Sub Επόμενο()
+        ' With no document type in the list there is nothing to start.
+        If Me.ParastBindingSource.Count = 0 Then Exit Sub
         Cursor.Current = Cursors.WaitCursor
         '
         With FrmDetails

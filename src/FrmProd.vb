@@ -111,8 +111,8 @@ Partial Public Class FrmProd
 
     Private Function ΚείμενοΓιαΦίλτρο() As String
         ' Doubling single quotes keeps the typed text inside the quoted literal of the filter
-        ' expression. For example, O'NEIL becomes O''NEIL.
-        Return Me.TextBox1.Text.Replace("'", "''")
+        ' expression. For example, O'NEIL becomes O''NEIL, and 5*0 becomes 5[*]0.
+        Return ΚείμενοΓιαLike(Me.TextBox1.Text)
     End Function
 
     ''' <summary>

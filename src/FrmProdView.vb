@@ -26,9 +26,9 @@ Public Class FrmProdView
     End Sub
 
     Private Sub ΕύρεσηΕίδους()
-        ' Doubling quotes stops an apostrophe from ending the filter literal; % and * still act as
-        ' wildcards.
-        Dim κείμενο As String = TextBox1.Text.Replace("'", "''")
+        ' Doubling quotes stops an apostrophe from ending the filter literal; % and * are searched
+        ' as typed.
+        Dim κείμενο As String = ΚείμενοΓιαLike(TextBox1.Text)
         ' Empty search text gives '%%', which shows every row with CustCode '0'.
         Me.ProdBindingSource.Filter = "(desc like '%" & κείμενο & "%' or code like '%" & κείμενο & "%') and CustCode ='0'"
         ProdDataGrid.Focus()

@@ -1,7 +1,8 @@
 Imports iPocket.iPocketDataSetUtil
 Public Class FrmΛίσταΠαραστατικών
     ''' <summary>
-    ''' Both stay 0 until a row is clicked, so the actions then act on row 0 with header id 0.
+    ''' The grid's current row and its document's header id, read when a row is clicked and again
+    ''' when an action starts. A row without a document, as in an empty list, gives header id 0.
     ''' </summary>
     Dim MyPublicIdHeader As Integer = 0
     Dim MyCurrentRow As Integer = 0
@@ -23,7 +24,11 @@ Public Class FrmΛίσταΠαραστατικών
         MyCurrentRow = Me.ΛίσταΠαραστατικώνDataGrid.CurrentRowIndex
         ' Column indexes follow the table style order, where 11 is id, 12 is idAddr, 4 is CustCode
         ' and 0 is ParCode. Reordering the column styles breaks these reads.
-        MyPublicIdHeader = ΛίσταΠαραστατικώνDataGrid.Item(Me.ΛίσταΠαραστατικώνDataGrid.CurrentRowIndex, 11)
+        Try
+            MyPublicIdHeader = ΛίσταΠαραστατικώνDataGrid.Item(Me.ΛίσταΠαραστατικώνDataGrid.CurrentRowIndex, 11)
+        Catch ex As Exception
+            MyPublicIdHeader = 0
+        End Try
     End Sub
 
     Private Sub ΜεταβολήΠαραστατικού()
@@ -73,6 +78,8 @@ Public Class FrmΛίσταΠαραστατικών
     End Sub
 
     Private Sub Button4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.Click
+        ΛίσταΠαραστατικώνDataGrid_Click(sender, e)
+        If MyPublicIdHeader = 0 Then Exit Sub
         ΜεταβολήΠαραστατικού()
     End Sub
 
@@ -81,6 +88,8 @@ Public Class FrmΛίσταΠαραστατικών
     End Sub
 
     Private Sub PictureBox3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
+        ΛίσταΠαραστατικώνDataGrid_Click(sender, e)
+        If MyPublicIdHeader = 0 Then Exit Sub
         If MsgBox("Να γίνει η εκτύπωση;", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             ΜεταβολήΠαραστατικού()
             ' This runs after ΜεταβολήΠαραστατικού so FrmDetails already points at the chosen
@@ -91,6 +100,8 @@ Public Class FrmΛίσταΠαραστατικών
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+        ΛίσταΠαραστατικώνDataGrid_Click(sender, e)
+        If MyPublicIdHeader = 0 Then Exit Sub
         If MsgBox("Να εκδοθεί το ακυρωτικό;", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             ΜεταβολήΠαραστατικού()
             FrmDetails.ΔημιουργίαΤουInvoiceTXTκαιΕκτύπωσήΤου(True, True)

@@ -31,4 +31,12 @@ Module Grids
         Λίστα.ResumeBinding()
         Λίστα.ResetBindings(False)
     End Sub
+
+    ''' <summary>
+    ''' Typed text for a filter's like pattern: quotes are doubled, and *, %, [ and ] stand in
+    ''' brackets, so they are searched as typed (a wildcard inside a pattern makes the filter throw).
+    ''' </summary>
+    Function ΚείμενοΓιαLike(ByVal Κείμενο As String) As String
+        Return Text.RegularExpressions.Regex.Replace(Κείμενο.Replace("'", "''"), "[\[\]*%]", "[$0]")
+    End Function
 End Module

@@ -109,7 +109,8 @@ Public Class FrmProdΕπιλεγμένο
     ''' <summary>
     ''' The header must be saved before the detail line, because the line is stored under
     ''' ΕπικεφαλίδαςID. Clearing the status text means later lines reuse the same id. If the header
-    ''' insert fails, a message is shown and the previous id is kept.
+    ''' insert fails, or a box of the line is not a number, a message is shown and the line is not
+    ''' saved; the screen stays for it.
     ''' </summary>
     Private Sub ΚαταχώρησηΓραμμής()
         System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
@@ -119,7 +120,7 @@ Public Class FrmProdΕπιλεγμένο
                 FrmDetails.ΚατάστασηΕπικεφαλίδας.Text = ""
             Catch ex As Exception
                 MsgBox(ex.Message)
-
+                Exit Sub
             End Try
 
         End If
@@ -138,9 +139,14 @@ Public Class FrmProdΕπιλεγμένο
             .TotalENDTextBox.Text = ΣυνολικήΑξίαGet()
             .VATPosostoTextBox.Text = ΦΠΑTextBox.Text
             ' CDec throws if any of these boxes holds text that is not a number, and then the line
-            ' is not saved.
-            .DetailsTableAdapter.InsertQuery(.IdTextBox1.Text, TextBoxΚωδικόςΕίδους.Text, CDec(ΠοσότηταTextBox4.Text), CDec(ΤιμήTextBox5.Text), _
-                CDec(ΕκπτωσηTextBox6.Text), CDec(ΑξίαTextBox8.Text), ΠεριγραφήΕίδουςTextBox2.Text, 0, ΣυνολικήΑξίαGet, ΦΠΑΑξίαGet, CDec(ΦΠΑTextBox.Text))
+            ' is not saved. The header stays with the open document, which the line can join later.
+            Try
+                .DetailsTableAdapter.InsertQuery(.IdTextBox1.Text, TextBoxΚωδικόςΕίδους.Text, CDec(ΠοσότηταTextBox4.Text), CDec(ΤιμήTextBox5.Text), _
+                    CDec(ΕκπτωσηTextBox6.Text), CDec(ΑξίαTextBox8.Text), ΠεριγραφήΕίδουςTextBox2.Text, 0, ΣυνολικήΑξίαGet, ΦΠΑΑξίαGet, CDec(ΦΠΑTextBox.Text))
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
 
             ' The line is ended here, since the filter that follows may not change and end it.
             .DetailsBindingSource.EndEdit()
@@ -263,23 +269,23 @@ Public Class FrmProdΕπιλεγμένο
         For i = 1 To Πρώτος.Length
 
             Select Case Mid(Πρώτος, i, 1)
-                Case 1, 2, 3, 4, 5, 6, 7, 8, 9, 0
+                Case "1", "2", "3", "4", "5", "6", "7", "8", "9", "0"
                     Δεύτερος = Δεύτερος & Mid(Πρώτος, i, 1)
                 Case Else
-                    Δεύτερος = Δεύτερος & ".0"
+                    Δεύτερος = Δεύτερος & "."
 
             End Select
 
         Next
         ' Discount = quantity * price * discount% / 100, and value = quantity * price - discount.
         ' For example, 2 * 10 at 5% gives a discount of 1 and a value of 19. The shown remaining
-        ' stock is stock - quantity. If a step fails, the boxes it did not reach keep their old
-        ' values.
+        ' stock is stock - quantity * the document's stock sign, as the saved line leaves it. If a
+        ' step fails, the boxes it did not reach keep their old values.
         Try
 
             ΕκπτωσηΕυρωTextBox7.Text = Δεύτερος * ΤιμήTextBox5.Text * ΕκπτωσηTextBox6.Text / 100
             ΑξίαTextBox8.Text = Δεύτερος * ΤιμήTextBox5.Text - ΕκπτωσηΕυρωTextBox7.Text
-            ΥπόλοιποTextBox9.Text = FrmProd.ΥπόλοιποΕπιλεγμένηςΓραμμήςGet - Δεύτερος
+            ΥπόλοιποTextBox9.Text = FrmProd.ΥπόλοιποΕπιλεγμένηςΓραμμήςGet - Δεύτερος * FrmParast.ΠρόσημοΕίδους
 
 
         Catch ex As Exception

@@ -60,7 +60,7 @@ Public Class frmCustAddrs
             Dim i As Integer = Me.CustAddrsDataGrid.CurrentRowIndex
             ΠελάτηΠόληΕπιλεγμένης = Me.CustAddrsDataGrid.Item(i, 2).ToString
         Catch ex As Exception
-            ΠελάτηΠόληΕπιλεγμένης = FrmCust.ΔιεύθυνσηΛογιστηρίου & ", " & FrmCust.ΠόληΛογιστηρίου
+            ΠελάτηΠόληΕπιλεγμένης = FrmCust.ΠόληΛογιστηρίου
         End Try
     End Function
 

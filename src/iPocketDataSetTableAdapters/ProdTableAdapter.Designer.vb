@@ -269,8 +269,7 @@ Namespace iPocketDataSetTableAdapters
             Me._commandCollection(2).Parameters.Add(param)
             Me._commandCollection(3) = New Global.System.Data.SqlServerCe.SqlCeCommand
             Me._commandCollection(3).Connection = Me.Connection
-            Me._commandCollection(3).CommandText = "SELECT ArTajinomisis, Category, Code, CustCode, [Desc], MM, Price, Vat, Ypoloipo,"& _ 
-                " id FROM Prod WHERE (Code = @Κωδικός)"
+            Me._commandCollection(3).CommandText = "SELECT MM FROM Prod WHERE (Code = @Κωδικός)"
             Me._commandCollection(3).CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter
             param.ParameterName = "@Κωδικός"
@@ -290,8 +289,7 @@ Namespace iPocketDataSetTableAdapters
             Me._commandCollection(4).Parameters.Add(param)
             Me._commandCollection(5) = New Global.System.Data.SqlServerCe.SqlCeCommand
             Me._commandCollection(5).Connection = Me.Connection
-            Me._commandCollection(5).CommandText = "SELECT ArTajinomisis, Category, Code, CustCode, [Desc], MM, Price, Vat, Ypoloipo,"& _ 
-                " id FROM Prod GROUP BY Price, CustCode, Code HAVING (Code = @Code) AND (CustCode"& _ 
+            Me._commandCollection(5).CommandText = "SELECT Price FROM Prod GROUP BY Price, CustCode, Code HAVING (Code = @Code) AND (CustCode"& _ 
                 " = @CustCode)"
             Me._commandCollection(5).CommandType = Global.System.Data.CommandType.Text
             param = New Global.System.Data.SqlServerCe.SqlCeParameter

@@ -43,6 +43,29 @@ Public Class DocumentListTests
     End Sub
 
     <Fact>
+    Public Sub ActionsTakeTheCurrentRowsDocumentAndNothingWithoutOne()
+        RunDay(Sub()
+                   Forms.Form1.Show()
+                   Pump()
+                   ChooseParameters("ASCII αρχείο 1253", "COM1", "από το 1ο")
+                   ' An empty list: its new row tapped, then reprint.
+                   Forms.Form1.MenuItem4.PerformClick()
+                   Pump()
+                   TapCell(Forms.FrmΛίσταΠαραστατικών.ΛίσταΠαραστατικώνDataGrid, 0, 0)
+                   Tap(Forms.FrmΛίσταΠαραστατικών.PictureBox3)
+                   Assert.Empty(Messages)
+                   IssueDocument("C001", "TDA", "5201", "3")
+                   ' The list opens on its first row, which is reprinted without a tap.
+                   File.Delete("/iPocket/Invoice.txt")
+                   Forms.Form1.MenuItem4.PerformClick()
+                   Pump()
+                   Answer("Yes", "Yes")
+                   Tap(Forms.FrmΛίσταΠαραστατικών.PictureBox3)
+               End Sub)
+        Assert.Contains("5201   Νερό 1,5 λίτρο           ΤΕΜ  3.00", File.ReadAllText("/iPocket/Invoice.txt"))
+    End Sub
+
+    <Fact>
     Public Sub DocumentOfATappedCustomerIsReprintedAndCancelledWithThatCustomer()
         RunDay(Sub()
                    Forms.Form1.Show()

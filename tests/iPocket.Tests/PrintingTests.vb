@@ -27,6 +27,21 @@ Public Class PrintingTests
                End Sub)
     End Sub
 
+    ''' <summary>The layout's counts may stand anywhere in their ten-column fields.</summary>
+    <Fact>
+    Public Sub FooterFollowsCountsThatStandLeftInTheirFields()
+        RunDay(Sub()
+                   Dim layout As String() = File.ReadAllLines("/iPocket/forms.txt")
+                   layout(0) = layout(0).Substring(0, 15) & "9".PadRight(11) & "10".PadRight(16) & "27".PadRight(10) & layout(0).Substring(52)
+                   File.WriteAllLines("/iPocket/forms.txt", layout)
+                   Forms.Form1.Show()
+                   Pump()
+                   ChooseParameters("ASCII αρχείο 1253", "COM1", "από το 1ο")
+                   IssueDocument("C004", "TDA", "5202", "1")
+               End Sub)
+        Assert.Contains("Τελική αξία:       1.36", File.ReadAllText("/iPocket/Invoice.txt"))
+    End Sub
+
     <Fact>
     Public Sub GreekLettersTakeTheCodesOfEachPrinter()
         Dim capitals As String = "ΑΒΓΔΕΖΗΘΙΚΛΜΝΞΟΠΡΣΤΥΦΧΨΩ"

@@ -70,11 +70,12 @@ Public Class RemoveAndDropTests
                    AddLine("5201", "3")
                    AddAnotherLine("6101", "2")
                    Assert.Equal(198.0, Forms.FrmProd.ΥπόλοιποΕπιλεγμένηςΓραμμήςGet())
-                   Forms.FrmDetails.DetailsBindingSource.Position = 1
+                   ' The product list is still on 6101 when the first line, 5201, is removed.
+                   Forms.FrmDetails.DetailsBindingSource.Position = 0
                    Tap(Forms.FrmDetails.Button1)
-                   Assert.Equal(200.0, Forms.FrmProd.ΥπόλοιποΕπιλεγμένηςΓραμμήςGet())
+                   Assert.Equal({100.0, 198.0}, {"5201", "6101"}.Select(Function(code) CDbl(Forms.FrmProd.IPocketDataSet.Prod.Select("Code = '" & code & "'")(0)("Ypoloipo"))))
                    Assert.Equal(1, Forms.FrmDetails.DetailsBindingSource.Count)
-                   Assert.Equal("1.53", Forms.FrmDetails.TextBoxΤελΑξία.Text)
+                   Assert.Equal("1.97", Forms.FrmDetails.TextBoxΤελΑξία.Text)
                    Answer("No")
                    Tap(Forms.FrmDetails.PictureBox2)
                    Assert.False(Forms.FrmDetails.Visible)
@@ -85,6 +86,55 @@ Public Class RemoveAndDropTests
                    Assert.False(Forms.FrmDetails.Visible)
                End Sub)
         Assert.Equal({0L, 0L}, Row("SELECT (SELECT count(*) FROM Headers), (SELECT count(*) FROM Details)"))
+    End Sub
+End Class
+
+Public Class LineScreenTests
+    ''' <summary>A decimal quantity is valued as typed; letters in the price or discount change nothing.</summary>
+    <Fact>
+    Public Sub DecimalQuantityIsValuedAndSavedAsTyped()
+        RunDay(Sub()
+                   Forms.Form1.Show()
+                   Pump()
+                   ChooseParameters("Καμμία", "COM1", "από το 1ο")
+                   StartDocument("C001", 0, "TDA")
+                   ' A wildcard inside the search is searched as typed, and no product is current.
+                   Type(Forms.FrmProd.TextBox1, "5*0")
+                   Assert.Equal(0, Forms.FrmProd.ProdBindingSource.Count)
+                   Type(Forms.FrmProd.TextBox1, "5201")
+                   With Forms.FrmProdΕπιλεγμένο
+                       Type(.ΠοσότηταTextBox4, "1.5")
+                       Assert.Equal({"0.675", "98.5"}, {.ΑξίαTextBox8.Text, .ΥπόλοιποTextBox9.Text})
+                       Type(.ΤιμήTextBox5, "x")
+                       Type(.ΕκπτωσηTextBox6, "x")
+                       Assert.Equal("0.675", .ΑξίαTextBox8.Text)
+                       Type(.ΤιμήTextBox5, "0.45")
+                       Type(.ΕκπτωσηTextBox6, "0")
+                       Tap(.PictureBox2)
+                   End With
+               End Sub)
+        Assert.Equal({1.5, 0.675}, Row("SELECT round(Quantity, 1), round(Total, 3) FROM Details"))
+    End Sub
+End Class
+
+Public Class PaymentTests
+    <Fact>
+    Public Sub PaymentCodeThatIsNoNumberCountsAsCredit()
+        RunDay(Sub()
+                   Forms.Form1.Show()
+                   Pump()
+                   ChooseParameters("ASCII αρχείο 1253", "COM1", "από το 1ο")
+                   StartDocument("C004", 0, "TDA")
+                   AddLine("5202", "1")
+                   SaveDocument()
+                   With Forms.FrmDetails
+                       Type(.TextBoxΤρΠληρωμής, "")
+                       Assert.Equal({"Με πίστωση", "0", "1.36"}, {.TextBoxΤρΠληρωμήςΠεριγραφή.Text, .TextBoxΕίσπραξη.Text, .TextBoxΝέοΥπόλ.Text})
+                   End With
+                   PrintDocument()
+               End Sub)
+        Assert.Contains("Πληρωμή: Επι πιστώσει", File.ReadAllText("/iPocket/Invoice.txt"))
+        Assert.Equal(0.0, Row("SELECT round(Pay, 2) FROM Headers")(0))
     End Sub
 End Class
 

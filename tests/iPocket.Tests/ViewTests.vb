@@ -20,6 +20,8 @@ Public Class ViewTests
                        Assert.Equal(1, Search(.TextBox1, .Button1, .CustBindingSource, "0987"))
                        Assert.Equal(1, Search(.TextBox1, .Button1, .CustBindingSource, "Ο'Μή"))
                        Assert.Equal(0, Search(.TextBox1, .Button1, .CustBindingSource, "C001"))
+                       ' A wildcard typed inside the text is searched as typed.
+                       Assert.Equal(0, Search(.TextBox1, .Button1, .CustBindingSource, "Ο*Μή"))
                    End With
                    Assert.Empty(Messages)
                End Sub)
@@ -36,6 +38,7 @@ Public Class ViewTests
                        Assert.Equal(1, Search(.TextBox1, .Button1, .ProdBindingSource, "Μπύρα"))
                        Assert.Equal(1, Search(.TextBox1, .Button1, .ProdBindingSource, "5202"))
                        Assert.Equal(0, Search(.TextBox1, .Button1, .ProdBindingSource, "κόλα'"))
+                       Assert.Equal(0, Search(.TextBox1, .Button1, .ProdBindingSource, "5*0"))
                    End With
                    Assert.Empty(Messages)
                End Sub)
