@@ -42,7 +42,6 @@ Public Class Form1
         Αποθήκη = ParamsTableAdapter.GetData.Item(0).TrackNumber.ToString()
         Πελάτης = ParamsTableAdapter.GetData.Item(0).LocationTravel.ToString()
         SalesMan = ΠωλητήςGet()
-        Κείμενο = ""
 
         Κείμενο = "PDA:" & PDA
         Κείμενο = Κείμενο & " Πωλητής:" & SalesMan
@@ -163,10 +162,10 @@ Public Class Form1
         ' user, and the port is closed.
         Dim Printer As AsciiCE = Nothing
         Try
-            Dim cErr As String = FrmParams.ΠροεπιλεγμένοςΕκτυπωτής
-            Dim Β As String = ""
+            Dim ΤύποςΕκτυπωτή As String = FrmParams.ΠροεπιλεγμένοςΕκτυπωτής
+            Dim Κείμενο As String = ""
             ' The "Καμμία" printer setting skips reprinting entirely. Nothing is read or written.
-            If cErr = "Καμμία" Then Exit Sub
+            If ΤύποςΕκτυπωτή = "Καμμία" Then Exit Sub
             Printer = New AsciiCE("PRINTERCE_LICENSE_KEY")
             Select Case FrmParams.ΠροεπιλεγμένηComm
                 Case "COM1"
@@ -200,7 +199,7 @@ Public Class Form1
             ' This code is sent before the printer type is checked, and the matching Chr(27) &
             ' Chr(18) is sent after the text.
             Printer.Text(Chr(27) & Chr(15))
-            Select Case cErr
+            Select Case ΤύποςΕκτυπωτή
                 Case "Intermec 6820"
                     Printer.Text(Chr(27) & "R" & Chr(14))
                 Case "Ascii printer Greek"
@@ -209,25 +208,24 @@ Public Class Form1
             ' below then re-encode the text for the chosen printer.
             Using X As System.IO.StreamReader = New System.IO.StreamReader("\iPocket\invoice.txt", True)
                 With X
-                    Β = .ReadToEnd
-                    Select Case cErr
+                    Κείμενο = .ReadToEnd
+                    Select Case ΤύποςΕκτυπωτή
                         Case "Intermec 6820"
-                            Β = DOSChar.ToPrint_Intermec6820_from_windows1253(Β)
+                            Κείμενο = DOSChar.ToPrint_Intermec6820_from_windows1253(Κείμενο)
                         Case "ASCII printer Greek", "ASCII αρχείο 437"
-                            Β = DOSChar.ToPC8Char(Β)
+                            Κείμενο = DOSChar.ToPC8Char(Κείμενο)
                         Case "ASCII αρχείο 1253"
-                            Β = Β
                     End Select
                     .Close()
                 End With
             End Using
-            Select Case cErr
+            Select Case ΤύποςΕκτυπωτή
                 Case "Intermec 6820", "ASCII printer Greek"
                     ' An empty invoice file still sends the closing control codes and closes the
                     ' port.
-                    If Β.Length > 0 Then
+                    If Κείμενο.Length > 0 Then
                         Printer.PrDialogBoxText("Αποστολή δεδομένων για εκτύπωση...", "Εκτύπωση", "Ακύρωση")
-                        Printer.Text(Β)
+                        Printer.Text(Κείμενο)
                         Printer.CrLf()
                     Else
                         MsgBox("Πρόβλημα στην εκτύπωση του Invoice.txt")
@@ -235,7 +233,7 @@ Public Class Form1
                     Printer.Text(Chr(27) & Chr(18))
                     Printer.CrLf()
                     ' For the Intermec the port stays open until the user dismisses this prompt.
-                    If cErr = "Intermec 6820" Then
+                    If ΤύποςΕκτυπωτή = "Intermec 6820" Then
                         MsgBox("Η εκτύπωση τελείωσε?")
                     End If
 
@@ -245,7 +243,7 @@ Public Class Form1
                     Dim Z As System.IO.StreamWriter
                     ' False overwrites the file, so Com.txt only ever holds the last invoice.
                     Z = New System.IO.StreamWriter("\iPocket\Com.txt", False)
-                    Z.WriteLine(Β)
+                    Z.WriteLine(Κείμενο)
                     Z.Flush()
                     Z.Close()
                     ' The port took the opening code above, so it is closed here too.

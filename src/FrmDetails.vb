@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Imports System.Data.SqlServerCe
-Imports PrinterCE.NetCF
+Imports FieldSoftware.PrinterCE_NetCF
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class FrmDetails
