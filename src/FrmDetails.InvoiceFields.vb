@@ -147,15 +147,13 @@ Partial Public Class FrmDetails
                 Try
                     Dim RepeatCounter As Integer
                     Dim NewBallance As Double
-                    Dim PreviosBallance As Double
-                    PreviosBallance = TextBoxΝέοΥπόλ.Text.ToString
+                    NewBallance = TextBoxΝέοΥπόλ.Text
 
                     ' Starts from the new-balance box and adds the net value (column 5) of every
                     ' row whose VAT rate (column 11) is 23. A bad value prints 0.00.
                     For RepeatCounter = 0 To ΠλήθοςΓραμμώνGet() - 1
-                        If DetailsDataGrid(RepeatCounter, 11) = 23 Then PreviosBallance = PreviosBallance + DetailsDataGrid(RepeatCounter, 5)
+                        If DetailsDataGrid(RepeatCounter, 11) = 23 Then NewBallance = NewBallance + DetailsDataGrid(RepeatCounter, 5)
                     Next
-                    NewBallance = PreviosBallance
                     FieldValue = Format(NewBallance, "0.00")
                 Catch ex As Exception
                     FieldValue = Format(0, "0.00")
@@ -164,25 +162,23 @@ Partial Public Class FrmDetails
             Case "Πρ. υπόλοιπο"
                 Try
                     Dim PreviosBallance As Double = 0
-                    Dim DefiniteBallance As Double
-                    Dim TotalValue As Double
-                    Dim ParadedegeibalanceType As Double
+                    Dim NewBallance As Double
+                    Dim DocumentTotal As Double
                     Dim RepeatCounter As Integer
-                    TotalValue = TextBoxΝέοΥπόλ.Text.ToString
-                    ParadedegeibalanceType = TextBoxΤελΑξία.Text.ToString
+                    NewBallance = TextBoxΝέοΥπόλ.Text
+                    DocumentTotal = TextBoxΤελΑξία.Text
                     ' Payment type 99 removes this document's total from the new-balance box. For
                     ' example, 500 - 120 = 380. Rows at rate 23 then add their net value. No case
                     ' negates the balance for cancellations, and any conversion error prints 0.00.
                     If TextBoxΤρΠληρωμής.Text = 99 Then
-                        PreviosBallance = TotalValue - ParadedegeibalanceType
-                    Else : PreviosBallance = TotalValue
+                        PreviosBallance = NewBallance - DocumentTotal
+                    Else : PreviosBallance = NewBallance
                     End If
 
                     For RepeatCounter = 0 To ΠλήθοςΓραμμώνGet() - 1
                         If DetailsDataGrid(RepeatCounter, 11) = 23 Then PreviosBallance = PreviosBallance + DetailsDataGrid(RepeatCounter, 5)
                     Next
-                    DefiniteBallance = PreviosBallance
-                    FieldValue = Format(DefiniteBallance, "0.00")
+                    FieldValue = Format(PreviosBallance, "0.00")
                 Catch ex As Exception
                     FieldValue = Format(0, "0.00")
                 End Try
@@ -197,19 +193,19 @@ Partial Public Class FrmDetails
             Case "Καθαρή αξία συνόλων"
                 ' Totals come from the form's text boxes, not from the grid, and are negated for
                 ' cancellations.
-                Dim ΚαθαρήΑξίαΟλικο As Double = TextBoxΚαθΑξία.Text.ToString
+                Dim ΚαθαρήΑξίαΟλικο As Double = TextBoxΚαθΑξία.Text
                 If ΕίναιΑκυρωτικό Then
                     ΚαθαρήΑξίαΟλικο = ΚαθαρήΑξίαΟλικο * -1
                 End If
                 FieldValue = Format(ΚαθαρήΑξίαΟλικο, "0.00")
             Case "Αξία ΦΠΑ συνόλων"
-                Dim ΑξίαΦΠΑΟλικό As Double = TextBoxΦΠΑ.Text.ToString
+                Dim ΑξίαΦΠΑΟλικό As Double = TextBoxΦΠΑ.Text
                 If ΕίναιΑκυρωτικό Then
                     ΑξίαΦΠΑΟλικό = ΑξίαΦΠΑΟλικό * -1
                 End If
                 FieldValue = Format(ΑξίαΦΠΑΟλικό, "0.00")
             Case "Τελική αξία συνόλων"
-                Dim ΑξίαΟλική As Double = TextBoxΤελΑξία.Text.ToString
+                Dim ΑξίαΟλική As Double = TextBoxΤελΑξία.Text
                 If ΕίναιΑκυρωτικό Then
                     ΑξίαΟλική = ΑξίαΟλική * -1
                 End If
@@ -222,7 +218,6 @@ Partial Public Class FrmDetails
             Case "Αξία ΦΠΑ 1"
                 Dim RepeatCounter As Integer
                 Dim VatOfVat1 As Double = 0
-                Dim Vat1number As Double
                 For RepeatCounter = 0 To ΠλήθοςΓραμμώνGet() - 1
                     ' Column 11 holds the row's VAT rate. Group 1 sums only rows at 13, and group
                     ' 2 only rows at 23. Rows at any other rate appear in neither group, though
@@ -231,39 +226,34 @@ Partial Public Class FrmDetails
                         VatOfVat1 = VatOfVat1 + DetailsDataGrid(RepeatCounter, 6)
                     End If
                 Next
-                Vat1number = VatOfVat1
                 If ΕίναιΑκυρωτικό Then
-                    Vat1number = Vat1number * -1
+                    VatOfVat1 = VatOfVat1 * -1
                 End If
-                FieldValue = Format(Vat1number, "0.00")
+                FieldValue = Format(VatOfVat1, "0.00")
             Case "Καθαρή αξία 1"
                 Dim RepeatCounter As Integer
                 Dim NetValueSum As Double = 0
-                Dim DefiniteNetValue As Double
                 For RepeatCounter = 0 To ΠλήθοςΓραμμώνGet() - 1
                     If DetailsDataGrid(RepeatCounter, 11) = 13 Then
                         NetValueSum = NetValueSum + DetailsDataGrid(RepeatCounter, 5)
                     End If
                 Next
-                DefiniteNetValue = NetValueSum
                 If ΕίναιΑκυρωτικό Then
-                    DefiniteNetValue = DefiniteNetValue * -1
+                    NetValueSum = NetValueSum * -1
                 End If
-                FieldValue = Format(DefiniteNetValue, "0.00")
+                FieldValue = Format(NetValueSum, "0.00")
             Case "Τελική αξία 1"
                 Dim RepeatCounter As Integer
                 Dim TotalValueSum As Double = 0
-                Dim DefiniteTotalValue As Double
                 For RepeatCounter = 0 To ΠλήθοςΓραμμώνGet() - 1
                     If DetailsDataGrid(RepeatCounter, 11) = 13 Then
                         TotalValueSum = TotalValueSum + DetailsDataGrid(RepeatCounter, 7)
                     End If
                 Next
-                DefiniteTotalValue = TotalValueSum
                 If ΕίναιΑκυρωτικό Then
-                    DefiniteTotalValue = DefiniteTotalValue * -1
+                    TotalValueSum = TotalValueSum * -1
                 End If
-                FieldValue = Format(DefiniteTotalValue, "0.00")
+                FieldValue = Format(TotalValueSum, "0.00")
             Case "Κατηγορία ΦΠΑ 2"
                 FieldValue = "2"
             Case "Ποσοστό ΦΠΑ 2"
@@ -271,45 +261,39 @@ Partial Public Class FrmDetails
             Case "Αξία ΦΠΑ 2"
                 Dim RepeatCounter As Integer
                 Dim VatOfVat2 As Double = 0
-                Dim Vat2number As Double
                 For RepeatCounter = 0 To ΠλήθοςΓραμμώνGet() - 1
                     If DetailsDataGrid(RepeatCounter, 11) = 23 Then
                         VatOfVat2 = VatOfVat2 + DetailsDataGrid(RepeatCounter, 6)
                     End If
                 Next
-                Vat2number = VatOfVat2
                 If ΕίναιΑκυρωτικό Then
-                    Vat2number = Vat2number * -1
+                    VatOfVat2 = VatOfVat2 * -1
                 End If
-                FieldValue = Format(Vat2number, "0.00")
+                FieldValue = Format(VatOfVat2, "0.00")
             Case "Καθαρή αξία 2"
                 Dim RepeatCounter As Integer
                 Dim NetValueSum As Double = 0
-                Dim DefiniteNetValue As Double
                 For RepeatCounter = 0 To ΠλήθοςΓραμμώνGet() - 1
                     If DetailsDataGrid(RepeatCounter, 11) = 23 Then
                         NetValueSum = NetValueSum + DetailsDataGrid(RepeatCounter, 5)
                     End If
                 Next
-                DefiniteNetValue = NetValueSum
                 If ΕίναιΑκυρωτικό Then
-                    DefiniteNetValue = DefiniteNetValue * -1
+                    NetValueSum = NetValueSum * -1
                 End If
-                FieldValue = Format(DefiniteNetValue, "0.00")
+                FieldValue = Format(NetValueSum, "0.00")
             Case "Τελική αξία 2"
                 Dim RepeatCounter As Integer
                 Dim TotalValueSum As Double = 0
-                Dim DefiniteTotalValue As Double
                 For RepeatCounter = 0 To ΠλήθοςΓραμμώνGet() - 1
                     If DetailsDataGrid(RepeatCounter, 11) = 23 Then
                         TotalValueSum = TotalValueSum + DetailsDataGrid(RepeatCounter, 7)
                     End If
                 Next
-                DefiniteTotalValue = TotalValueSum
                 If ΕίναιΑκυρωτικό Then
-                    DefiniteTotalValue = DefiniteTotalValue * -1
+                    TotalValueSum = TotalValueSum * -1
                 End If
-                FieldValue = Format(DefiniteTotalValue, "0.00")
+                FieldValue = Format(TotalValueSum, "0.00")
             Case "Κατηγορία ΦΠΑ 3"
             Case "Ποσοστό ΦΠΑ 3"
             Case "Αξία ΦΠΑ 3"
@@ -319,10 +303,9 @@ Partial Public Class FrmDetails
         Return FieldValue
     End Function
     Private Function ΕπικεφαλίδαΠλήθοςΓραμμών() As Integer
-        Dim ComputerPath As String = "\iPocket"
         Dim LineSelection As Integer
         Try
-            Using objReader As New System.IO.StreamReader(ComputerPath & "\forms.txt")
+            Using objReader As New System.IO.StreamReader("\iPocket\forms.txt")
                 Dim sLine As String = ""
                 Do
                     sLine = objReader.ReadLine()

@@ -2,11 +2,11 @@ Partial Public Class FrmDetails
     Inherits System.Windows.Forms.Form
 
     Private Sub ΔημιούργησεΕπιεκφαλίδαΣτοInvoiceTXT(ByVal Είναι_ή_οχι_Ακυρωτικό As Boolean, ByVal Επανεκτύπωση As Boolean)
-        Dim MyΚωδικόςΠαραστατικού As String = Trim(FrmParast.ΚωδικόςΠαραστατικούΕπιλεγμένος.ToString)
+        Dim MyΚωδικόςΠαραστατικού As String = Trim(FrmParast.ΚωδικόςΠαραστατικούΕπιλεγμένος())
         Try
             'Δημιουργία πίνακα με τους λήπτες των γραμμών
             Dim I As Integer
-            Dim MyΓραμμήΦόρμας, MySub, MyPos, MyWid As Object
+            Dim MyΓραμμήΦόρμας, MyPos, MyWid As Object
             Dim MyStr, MyStrExtracted As String
             ' Index 0 is never written out. Form line numbers in the layout must lie between 1 and
             ' ΕπικεφαλίδαΠλήθοςΓραμμών(). A larger one throws, and the catch below then stops
@@ -44,16 +44,16 @@ Partial Public Class FrmDetails
                 MsgBox("Πρόβλημα στο αρχείο φόρμας (επικεφαλίδα): Forms.txt" & vbNewLine & "ΔημιούργησεΕπιεκφαλίδαΣτοInvoiceTXT")
             End Try
             'Παρουσίαση
-            Dim MyButParastatiko As String = ""
+            Dim MyΚείμενοΤμήματος As String = ""
             ' Each line is preceded by a newline, so the block opens with an empty line and has no
             ' trailing newline. Unfilled lines are Nothing and print as empty.
             For I = 1 To ΕπικεφαλίδαΠλήθοςΓραμμών()
-                MyButParastatiko = MyButParastatiko & ControlChars.NewLine & MyArray(I)
+                MyΚείμενοΤμήματος = MyΚείμενοΤμήματος & ControlChars.NewLine & MyArray(I)
             Next I
             ' False truncates Invoice.txt. The header must therefore be written before the item
             ' lines and the footer, which both append.
             Using FileWrite As New System.IO.StreamWriter("\iPocket\Invoice.txt", False)
-                FileWrite.Write(MyButParastatiko)
+                FileWrite.Write(MyΚείμενοΤμήματος)
                 FileWrite.Close()
             End Using
         Catch ex As Exception
@@ -63,11 +63,11 @@ Partial Public Class FrmDetails
 
     Private Sub ΔημιούργησεΓραμμέςΕιδώνΣτοInvoiceTXT(ByVal Είναι_ή_οχι_Ακυρωτικό As Boolean, ByVal Επανεκτύπωση As Boolean)
         Dim MyArray(ΕιδώνΠλήθοςΓραμμών()) As String
-        Dim I, J, K As Integer
+        Dim I, K As Integer
         K = 0
-        Dim MyΚωδικόςΠαραστατικού As String = Trim(FrmParast.ΚωδικόςΠαραστατικούΕπιλεγμένος.ToString)
+        Dim MyΚωδικόςΠαραστατικού As String = Trim(FrmParast.ΚωδικόςΠαραστατικούΕπιλεγμένος())
         'Αριθμός γραμμών που αρχίζει θέση εκατοστημορίων:
-        Dim MyΗμερομηνίαΘέσηΆρχισηςΤιμών As Integer = ΕιδώνΠλήθοςΓραμμών() - ΠλήθοςΓραμμώνGet()
+        Dim MyΠλήθοςΚενώνΓραμμών As Integer = ΕιδώνΠλήθοςΓραμμών() - ΠλήθοςΓραμμώνGet()
         'Καταγραφες εκτύπωσης Δέλτοιο γραμμών με αν χρειαστεί τα εκατοστημόρια και στη επόμενη συνεχής καταγραφή εκτύπωσης
 
         Try
@@ -75,7 +75,7 @@ Partial Public Class FrmDetails
             ' at 0, selects the row whose values fill the fields.
             For MyCounter As Integer = 0 To ΠλήθοςΓραμμώνGet() - 1
                 'Δημιουργία πίνακα με τους λήπτες των γραμμών
-                Dim MyΓραμμήΦόρμας, MySub, MyPos, MyWid As Object
+                Dim MyΓραμμήΦόρμας, MyPos, MyWid As Object
                 Dim MyStr, MyStrExtracted As String
                 'φόρτωση στον MyArray με τα περιεχόμενα του πίνακα φόρμας 
                 Try
@@ -112,7 +112,7 @@ Partial Public Class FrmDetails
                 End Using
             Next
             ' Για τα εκατοστημόρια και στη επόμενη πάλι μπαίνουν οι αλλαγές των σειρών
-            For I = 1 To MyΗμερομηνίαΘέσηΆρχισηςΤιμών
+            For I = 1 To MyΠλήθοςΚενώνΓραμμών
                 Using MyFile2 As New System.IO.StreamWriter("\iPocket\Invoice.txt", True)
                     MyFile2.WriteLine("")
                     MyFile2.Close()
@@ -125,11 +125,11 @@ Partial Public Class FrmDetails
 
 
     Private Sub ΔημιούργησεΥποσέλιδοΣτοInvoiceTXT(ByVal Είναι_ή_οχι_Ακυρωτικό As Boolean, ByVal Επανεκτύπωση As Boolean)
-        Dim MyΚωδικόςΠαραστατικού As String = Trim(FrmParast.ΚωδικόςΠαραστατικούΕπιλεγμένος.ToString)
+        Dim MyΚωδικόςΠαραστατικού As String = Trim(FrmParast.ΚωδικόςΠαραστατικούΕπιλεγμένος())
         Try
             'Δημιουργία πίνακα με τους λήπτες των γραμμών
             Dim I As Integer
-            Dim MyΓραμμήΦόρμας, MySub, MyPos, MyWid As Object
+            Dim MyΓραμμήΦόρμας, MyPos, MyWid As Object
             Dim MyStr, MyStrExtracted As String
             ' Same bounds as the header: footer line numbers above ΥποσέλιδοΠλήθοςΓραμμών() throw
             ' and stop the read.
@@ -157,12 +157,12 @@ Partial Public Class FrmDetails
                 MsgBox("Πρόβλημα στο αρχείο φόρμας (Υποσέλιδο): Forms.txt" & vbNewLine & "ΔημιούργησεΥποσέλιδοΣτοInvoiceTXT")
             End Try
             'Παρουσίαση
-            Dim MyButParastatiko As String = ""
+            Dim MyΚείμενοΤμήματος As String = ""
             For I = 1 To ΥποσέλιδοΠλήθοςΓραμμών()
-                MyButParastatiko = MyButParastatiko & ControlChars.NewLine & MyArray(I)
+                MyΚείμενοΤμήματος = MyΚείμενοΤμήματος & ControlChars.NewLine & MyArray(I)
             Next I
             Using FileWrite As New System.IO.StreamWriter("\iPocket\Invoice.txt", True)
-                FileWrite.Write(MyButParastatiko)
+                FileWrite.Write(MyΚείμενοΤμήματος)
                 FileWrite.Close()
             End Using
         Catch ex As Exception

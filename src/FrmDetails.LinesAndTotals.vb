@@ -286,7 +286,7 @@ Partial Public Class FrmDetails
 
         Try
             ' Example: 12.5 is shown as "12.50". If formatting fails, 0 is shown.
-            TextBoxΚαθΑξία.Text = Format(CDbl(Sums.ToString), "0.00")
+            TextBoxΚαθΑξία.Text = Format(Sums, "0.00")
         Catch x As Exception
             TextBoxΚαθΑξία.Text = 0
         End Try
@@ -295,7 +295,7 @@ Partial Public Class FrmDetails
 
     Private Sub ΕνημέρωσηΣυνόλωνTextBoxΦΠΑ(ByVal SumsΦΠΑ As Double)
         Try
-            TextBoxΦΠΑ.Text = Format(CDbl(SumsΦΠΑ.ToString), "0.00")
+            TextBoxΦΠΑ.Text = Format(SumsΦΠΑ, "0.00")
         Catch x As Exception
             TextBoxΦΠΑ.Text = 0
         End Try
@@ -304,7 +304,7 @@ Partial Public Class FrmDetails
     Private Sub ΕνημέρωσηΣυνόλωνΤελΑξία(ByVal SumsΣύνολο As Double)
 
         Try
-            TextBoxΤελΑξία.Text = Format(CDbl(SumsΣύνολο.ToString), "0.00")
+            TextBoxΤελΑξία.Text = Format(SumsΣύνολο, "0.00")
         Catch x As Exception
             TextBoxΤελΑξία.Text = 0
         End Try
@@ -314,7 +314,7 @@ Partial Public Class FrmDetails
     Private Sub ΕνημέρωσηΣυνόλωνΕίσπραξη()
         Try
             ' The receipt copies the gross amount rounded to two decimals.
-            TextBoxΕίσπραξη.Text = Format(CDbl(TextBoxΤελΑξία.Text.ToString), "0.00")
+            TextBoxΕίσπραξη.Text = Format(CDbl(TextBoxΤελΑξία.Text), "0.00")
         Catch x As Exception
             TextBoxΕίσπραξη.Text = 0
         End Try
@@ -379,11 +379,11 @@ Partial Public Class FrmDetails
         'Όπως και στην κλειση της φορμας
         If ΠλήθοςΓραμμώνGet() = 0 Then
             Try
-                HeadersTableAdapter.DeleteQueryByIdHeader((HeaderIDTextBoxGet()))
+                HeadersTableAdapter.DeleteQueryByIdHeader(HeaderIDTextBoxGet())
             Catch ex As Exception
             End Try
             Try
-                DetailsTableAdapter.DeleteQueryByIdHeader((HeaderIDTextBoxGet()))
+                DetailsTableAdapter.DeleteQueryByIdHeader(HeaderIDTextBoxGet())
             Catch ex As Exception
             End Try
             ΕκλεισαΤοΠαραστατικό()
@@ -407,11 +407,11 @@ Partial Public Class FrmDetails
                 PictureBox2.Visible = False
             Else
                 Try
-                    HeadersTableAdapter.DeleteQueryByIdHeader((HeaderIDTextBoxGet()))
+                    HeadersTableAdapter.DeleteQueryByIdHeader(HeaderIDTextBoxGet())
                 Catch ex As Exception
                 End Try
                 Try
-                    DetailsTableAdapter.DeleteQueryByIdHeader((HeaderIDTextBoxGet()))
+                    DetailsTableAdapter.DeleteQueryByIdHeader(HeaderIDTextBoxGet())
                 Catch ex As Exception
                 End Try
                 ΕκλεισαΤοΠαραστατικό()
@@ -440,7 +440,7 @@ Partial Public Class FrmDetails
 
     End Sub
 
-    Private Sub mm(ByVal Texts As String)
+    Private Sub Μήνυμα(ByVal Texts As String)
         MsgBox(Texts)
     End Sub
 
