@@ -4,7 +4,7 @@ Partial Public Class FrmProd
     ''' <summary>
     ''' Read when the form is constructed. ComboBox1_TextChanged keeps it in step afterwards.
     ''' </summary>
-    Public ΤρόποςΑναζήσηςΕίδους As String = ΠροεπιλεγμένοςΤρόποςΑναζήτησης()
+    Public ΤρόποςΑναζήτησηςΕίδους As String = ΠροεπιλεγμένοςΤρόποςΑναζήτησης()
 
 
     ''' <summary>
@@ -38,8 +38,7 @@ Partial Public Class FrmProd
         ' found. Converting its text fails when it is empty or not a number, and then the grid's
         ' Price column is used, then 0.
         Try
-            Dim x As Double = Me.PriceTextBox.Text
-            Return x
+            Return Me.PriceTextBox.Text
         Catch ex As Exception
             Try
                 Return CDbl(ΠάρεΤιμήΚελιούΤρέχουσαςΓραμμής(4))
@@ -69,7 +68,7 @@ Partial Public Class FrmProd
 
     Private Sub FrmProd_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         ' Clearing the search text raises TextChanged. When the combo texts change, their handlers
-        ' rewrite the settings files, and ComboBox1's handler also refreshes ΤρόποςΑναζήσηςΕίδους.
+        ' rewrite the settings files, and ComboBox1's handler also refreshes ΤρόποςΑναζήτησηςΕίδους.
         Me.TextBox1.Text = ""
         Me.ComboBox1.Text = ΠροεπιλεγμένοςΤρόποςΑναζήτησης()
         Me.ComboBox2.Text = ΕνεργοποιημένοςΤιμοκατάλογος()
@@ -133,8 +132,8 @@ Partial Public Class FrmProd
         ' Item(0) throws when the customer has no price-list row for this code. The grid's Price
         ' column is then shown, and 0 if even that fails.
         Try
-            Dim kwd As String = Me.ProdDataGrid.Item(Me.ProdDataGrid.CurrentRowIndex, 0)
-            Me.PriceTextBox.Text = Me.Prod1TableAdapter.GetDataByΦέρεΤιμήΠελάτηΣτονΤιμοκατάλογο(kwd, FrmCust.ΚωδικόςΠελάτη().ToString).Item(0).Price.ToString
+            Dim Κωδικός As String = Me.ProdDataGrid.Item(Me.ProdDataGrid.CurrentRowIndex, 0)
+            Me.PriceTextBox.Text = Me.Prod1TableAdapter.GetDataByΦέρεΤιμήΠελάτηΣτονΤιμοκατάλογο(Κωδικός, FrmCust.ΚωδικόςΠελάτη()).Item(0).Price.ToString
         Catch ex As Exception
             Try
                 Me.PriceTextBox.Text = Me.ProdDataGrid.Item(Me.ProdDataGrid.CurrentRowIndex, 4)
@@ -208,7 +207,7 @@ Partial Public Class FrmProd
     End Sub
 
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ΚουμπίΕπιλογήςΕίδουςΠατήθηκε()
         End If
     End Sub
@@ -343,7 +342,7 @@ Partial Public Class FrmProd
         Me.TextBox1.BackColor = Color.Yellow
         ' A mode not listed here leaves the filter as it was. This includes Nothing, which comes
         ' from an empty settings file.
-        Select Case Me.ΤρόποςΑναζήσηςΕίδους
+        Select Case Me.ΤρόποςΑναζήτησηςΕίδους
             Case "μεικτός"
                 If ΕνεργοποιημένοςΤιμοκατάλογος() = "Ναί" Then
                     ' The customer's own rows are tried first. If none match, the same search runs
@@ -418,7 +417,7 @@ Partial Public Class FrmProd
     End Sub
 
     Private Sub ProdDataGrid_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ProdDataGrid.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ΚουμπίΕπιλογήςΕίδουςΠατήθηκε()
         End If
     End Sub
@@ -428,45 +427,43 @@ Partial Public Class FrmProd
         ' False overwrites the file, so it holds only the last chosen mode.
         ' ΠροεπιλεγμένοςΤρόποςΑναζήτησης reads that back as the first line.
         file = New System.IO.StreamWriter("\iPocket\TrAnazht.txt", False)
-        Dim prompt As String = ComboBox1.Text.ToString()
-        file.WriteLine(prompt)
+        file.WriteLine(ComboBox1.Text)
         file.Flush()
         file.Close()
-        ΤρόποςΑναζήσηςΕίδους = Me.ComboBox1.Text
+        ΤρόποςΑναζήτησηςΕίδους = Me.ComboBox1.Text
     End Sub
     Public Function ΠροεπιλεγμένοςΤρόποςΑναζήτησης() As String
-        Dim Prp As String = ""
+        Dim Ρύθμιση As String = ""
         Try
             Dim file As System.IO.StreamReader
             file = New System.IO.StreamReader("\iPocket\TrAnazht.txt")
-            Prp = file.ReadLine()
+            Ρύθμιση = file.ReadLine()
             file.Close()
         Catch ex As Exception
             ' A missing or unreadable file falls back to the mixed mode.
-            Prp = "μεικτός"
+            Ρύθμιση = "μεικτός"
         End Try
-        Return Prp
+        Return Ρύθμιση
     End Function
     Public Function ΕνεργοποιημένοςΤιμοκατάλογος() As String
-        Dim Prp As String = ""
+        Dim Ρύθμιση As String = ""
         Try
             Dim file As System.IO.StreamReader
             file = New System.IO.StreamReader("\iPocket\EnerTimok.txt")
-            Prp = file.ReadLine()
+            Ρύθμιση = file.ReadLine()
             file.Close()
         Catch ex As Exception
             ' Any value other than "Ναί", including this fallback, means the customer price list
             ' is off.
-            Prp = "μεικτός"
+            Ρύθμιση = "μεικτός"
         End Try
-        Return Prp
+        Return Ρύθμιση
     End Function
 
     Private Sub ComboBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.TextChanged
         Dim file As System.IO.StreamWriter
         file = New System.IO.StreamWriter("\iPocket\EnerTimok.txt", False)
-        Dim prompt As String = ComboBox2.Text.ToString()
-        file.WriteLine(prompt)
+        file.WriteLine(ComboBox2.Text)
         file.Flush()
         file.Close()
     End Sub

@@ -17,17 +17,17 @@ Public Class FrmProdΕπιλεγμένο
     ''' </summary>
     Private Function ΚαταχώρησηΝέουHeaderΚαιΕπιστροφήΤουID() As Integer
         'Αποθήκευση του επικεφαλής
-        Dim Π As String = " "
+        Dim Πωλητής As String = " "
         ' If the salesperson cannot be read, a single space is stored in its place.
         Try
-            Π = Form1.ΠωλητήςGet
+            Πωλητής = Form1.ΠωλητήςGet
         Catch ex As Exception
-            Π = " "
+            Πωλητής = " "
         End Try
 
-        Dim res As Integer = FrmHeaders.HeadersTableAdapter.Insert(FrmParast.ΚωδικόςΠαραστατικούΕπιλεγμένος, _
+        FrmHeaders.HeadersTableAdapter.Insert(FrmParast.ΚωδικόςΠαραστατικούΕπιλεγμένος, _
        FrmParast.ΠροηγούμενοςΑυξωνΑριθμός + 1, _
-            Date.Now, FrmCust.ΚωδικόςΠελάτη, Π, FrmCust.ΚωδικόςΤρόπουΠληρωμής, _
+            Date.Now, FrmCust.ΚωδικόςΠελάτη, Πωλητής, FrmCust.ΚωδικόςΤρόπουΠληρωμής, _
             frmCustAddrs.ΚωδικόςΠελάτηΔιεύθυνσηΕπιλεγμένηID, FrmDetails.TextBoxΚαθΑξία.Text, FrmDetails.TextBoxΤελΑξία.Text, _
             FrmDetails.TextBoxΦΠΑ.Text, FrmDetails.TextBoxΕίσπραξη.Text)
 
@@ -37,9 +37,7 @@ Public Class FrmProdΕπιλεγμένο
         Try
             ' Takes the id from the last row of a fresh GetData, so the row just inserted must
             ' come back last.
-            Dim id = FrmHeaders.HeadersTableAdapter.GetData.Item(Count - 1).id
-
-            Return id.ToString
+            Return FrmHeaders.HeadersTableAdapter.GetData.Item(Count - 1).id
 
         Catch ex As Exception
             Return 0
@@ -100,7 +98,7 @@ Public Class FrmProdΕπιλεγμένο
                 ΦΠΑΑξία = 0
 
             End Try
-            Return 0 + (Αποτέλεσμα * ΦΠΑΑξία / 100)
+            Return Αποτέλεσμα * ΦΠΑΑξία / 100
         Catch ex As Exception
             Return 0
         End Try
@@ -385,7 +383,6 @@ Public Class FrmProdΕπιλεγμένο
         Dim i As Integer
         Dim ΚανονικόςΑριθμός As Double
         Dim Αριστερά, Δεξιά, Μορίου As Double
-        i = InStr(Αρ, ".")
         i = InStr(Αρ, ".")
         If i = 0 Then
             i = InStr(Αρ, ",")
