@@ -3,7 +3,7 @@ Public Class FrmParast
 
     Private Sub FrmParast_KeyPress(ByVal sender As Object, _
                         ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             Επόμενο()
         End If
 
@@ -82,7 +82,7 @@ Public Class FrmParast
         Try
             ' Case-insensitive match on the description. Any failure, such as no selected row,
             ' counts as not a receipt.
-            If InStr(1, ΠεριγραφήΠαραστατικού.ToString, "είσπρ", CompareMethod.Text) > 0 Then
+            If InStr(1, ΠεριγραφήΠαραστατικού(), "είσπρ", CompareMethod.Text) > 0 Then
 
                 Return True
 
@@ -145,7 +145,7 @@ Public Class FrmParast
 
         ' Enter is caught on the grid as well, since without KeyPreview the form's KeyPress does
         ' not see keys while the grid has focus.
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             Επόμενο()
         End If
     End Sub

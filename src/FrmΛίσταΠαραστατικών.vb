@@ -4,7 +4,7 @@ Public Class FrmΛίσταΠαραστατικών
     ''' The grid's current row and its document's header id, read when a row is clicked and again
     ''' when an action starts. A row without a document, as in an empty list, gives header id 0.
     ''' </summary>
-    Dim MyPublicIdHeader As Integer = 0
+    Dim MyIdHeader As Integer = 0
     Dim MyCurrentRow As Integer = 0
 
     Private Sub FrmΛίσταΠαραστατικών_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
@@ -25,9 +25,9 @@ Public Class FrmΛίσταΠαραστατικών
         ' Column indexes follow the table style order, where 11 is id, 12 is idAddr, 4 is CustCode
         ' and 0 is ParCode. Reordering the column styles breaks these reads.
         Try
-            MyPublicIdHeader = ΛίσταΠαραστατικώνDataGrid.Item(Me.ΛίσταΠαραστατικώνDataGrid.CurrentRowIndex, 11)
+            MyIdHeader = ΛίσταΠαραστατικώνDataGrid.Item(Me.ΛίσταΠαραστατικώνDataGrid.CurrentRowIndex, 11)
         Catch ex As Exception
-            MyPublicIdHeader = 0
+            MyIdHeader = 0
         End Try
     End Sub
 
@@ -36,7 +36,7 @@ Public Class FrmΛίσταΠαραστατικών
         Dim CustCode As String = Me.ΛίσταΠαραστατικώνDataGrid.Item(MyCurrentRow, 4)
 
         FrmCust.Show()
-        ΒάλεΦίλτρο(FrmCust.CustBindingSource, "Code='" & CustCode.ToString & "'")
+        ΒάλεΦίλτρο(FrmCust.CustBindingSource, "Code='" & CustCode & "'")
 
         Dim idAddr As Integer
         Try
@@ -55,8 +55,8 @@ Public Class FrmΛίσταΠαραστατικών
 
         FrmDetails.Show()
 
-        FrmDetails.ΔείξεΤιςΓραμμέςΤουΠαραστατικού(MyPublicIdHeader)
-        FrmDetails.IdTextBox1.Text = MyPublicIdHeader
+        FrmDetails.ΔείξεΤιςΓραμμέςΤουΠαραστατικού(MyIdHeader)
+        FrmDetails.IdTextBox1.Text = MyIdHeader
 
         FrmDetails.TabControl1.SelectedIndex = 3
         'Με τον Selected Index ανοίγει στην ενεργή σελίδα τις τελικές καταστάσεις
@@ -79,7 +79,7 @@ Public Class FrmΛίσταΠαραστατικών
 
     Private Sub Button4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.Click
         ΛίσταΠαραστατικώνDataGrid_Click(sender, e)
-        If MyPublicIdHeader = 0 Then Exit Sub
+        If MyIdHeader = 0 Then Exit Sub
         ΜεταβολήΠαραστατικού()
     End Sub
 
@@ -89,7 +89,7 @@ Public Class FrmΛίσταΠαραστατικών
 
     Private Sub PictureBox3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
         ΛίσταΠαραστατικώνDataGrid_Click(sender, e)
-        If MyPublicIdHeader = 0 Then Exit Sub
+        If MyIdHeader = 0 Then Exit Sub
         If MsgBox("Να γίνει η εκτύπωση;", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             ΜεταβολήΠαραστατικού()
             ' This runs after ΜεταβολήΠαραστατικού so FrmDetails already points at the chosen
@@ -101,7 +101,7 @@ Public Class FrmΛίσταΠαραστατικών
 
     Private Sub PictureBox1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         ΛίσταΠαραστατικώνDataGrid_Click(sender, e)
-        If MyPublicIdHeader = 0 Then Exit Sub
+        If MyIdHeader = 0 Then Exit Sub
         If MsgBox("Να εκδοθεί το ακυρωτικό;", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             ΜεταβολήΠαραστατικού()
             FrmDetails.ΔημιουργίαΤουInvoiceTXTκαιΕκτύπωσήΤου(True, True)

@@ -6,7 +6,6 @@ Module Paths
     ''' <remarks>Στην PDA</remarks>
     Public Function ΕφαρμογήςPathΣτοPDA() As String
         ' Current directory, not the assembly folder the table adapters use for iPocket.sdf.
-        Dim strReturn As String = System.IO.Directory.GetCurrentDirectory()
-        Return strReturn
+        Return System.IO.Directory.GetCurrentDirectory()
     End Function
 End Module

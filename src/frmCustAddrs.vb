@@ -2,8 +2,8 @@ Public Class frmCustAddrs
     Public ΠλήθοςΔιευθύνσεων As Integer = 0
 
     Private Sub frmCustAddrs_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        ' ChrW(13) is Enter, which proceeds like the next button.
-        If e.KeyChar = ChrW(13) Then
+        ' Enter (ControlChars.Cr) proceeds like the next button.
+        If e.KeyChar = ControlChars.Cr Then
             Επόμενο()
         End If
     End Sub
@@ -80,7 +80,7 @@ Public Class frmCustAddrs
     End Sub
 
     Private Sub CustAddrsDataGrid_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles CustAddrsDataGrid.KeyPress
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             Επόμενο()
         End If
     End Sub

@@ -11,7 +11,6 @@ Public Class ftpTest
         Dim iii As Integer
         Dim k As Integer
         Dim kk As Integer
-        Dim kkk As Integer
         Dim cols As Integer
 
         Dim p As Process
@@ -35,9 +34,9 @@ Public Class ftpTest
         For ii = 0 To cols
 
             If ii <> cols Then
-                s = s & HeadersTableAdapter.GetData.Columns(ii).ColumnName.ToString & ";"
+                s = s & HeadersTableAdapter.GetData.Columns(ii).ColumnName & ";"
             Else
-                s = s & HeadersTableAdapter.GetData.Columns(ii).ColumnName.ToString & Chr(13) & Chr(10)
+                s = s & HeadersTableAdapter.GetData.Columns(ii).ColumnName & vbCrLf
             End If
         Next ii
         For ii = 0 To i
@@ -51,7 +50,7 @@ Public Class ftpTest
                 If iii <> cols Then
                     s = s + HeadersDataGrid.Item(ii, iii).ToString & ";"
                 Else
-                    s = s + HeadersDataGrid.Item(ii, iii).ToString & Chr(13) & Chr(10)
+                    s = s + HeadersDataGrid.Item(ii, iii).ToString & vbCrLf
                 End If
             Next iii
         Next ii
@@ -66,9 +65,9 @@ Public Class ftpTest
 
         For k = 0 To cols
             If k <> cols Then
-                s = s & Details4ExportTableAdapter.GetData.Columns(k).ColumnName.ToString & ";"
+                s = s & Details4ExportTableAdapter.GetData.Columns(k).ColumnName & ";"
             Else
-                s = s & Details4ExportTableAdapter.GetData.Columns(k).ColumnName.ToString & Chr(13) & Chr(10)
+                s = s & Details4ExportTableAdapter.GetData.Columns(k).ColumnName & vbCrLf
             End If
         Next k
 
@@ -80,7 +79,7 @@ Public Class ftpTest
                 If kk <> cols Then
                     s = s + Details4ExportDataGrid.Item(k, kk).ToString & ";"
                 Else
-                    s = s + Details4ExportDataGrid.Item(k, kk).ToString & Chr(13) & Chr(10)
+                    s = s + Details4ExportDataGrid.Item(k, kk).ToString & vbCrLf
                 End If
 
             Next kk
