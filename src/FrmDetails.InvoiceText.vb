@@ -63,8 +63,7 @@ Partial Public Class FrmDetails
 
     Private Sub ΔημιούργησεΓραμμέςΕιδώνΣτοInvoiceTXT(ByVal Είναι_ή_οχι_Ακυρωτικό As Boolean, ByVal Επανεκτύπωση As Boolean)
         Dim MyArray(ΕιδώνΠλήθοςΓραμμών()) As String
-        Dim I, K As Integer
-        K = 0
+        Dim I As Integer
         Dim MyΚωδικόςΠαραστατικού As String = Trim(FrmParast.ΚωδικόςΠαραστατικούΕπιλεγμένος())
         'Αριθμός γραμμών που αρχίζει θέση εκατοστημορίων:
         Dim MyΠλήθοςΚενώνΓραμμών As Integer = ΕιδώνΠλήθοςΓραμμών() - ΠλήθοςΓραμμώνGet()
